@@ -1,0 +1,62 @@
+Partial Class frmRad
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents txtTubeDistance As System.Windows.Forms.TextBox
+    Public WithEvents txtTubeKV As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Public WithEvents cboAlaraDistanceUnits As System.Windows.Forms.ComboBox
+    Friend WithEvents grpAlaraShielding As System.Windows.Forms.GroupBox
+    Public WithEvents cboAlaraThicknessUnits As System.Windows.Forms.ComboBox
+    Public WithEvents cboAlaraShieldMaterial As System.Windows.Forms.ComboBox
+    Public WithEvents lblAlaraSelectShieldThicknessUnits As System.Windows.Forms.Label
+    Public WithEvents lblAlaraShieldMaterial As System.Windows.Forms.Label
+    Public WithEvents txtAlaraShieldThickness As System.Windows.Forms.TextBox
+    Public WithEvents lblAlaraShieldThicknessUnits As System.Windows.Forms.Label
+    Public WithEvents lblAlaraShieldThickness As System.Windows.Forms.Label
+    Public WithEvents grpAlaraCalculation As System.Windows.Forms.GroupBox
+    Public WithEvents optAlaraCalc0 As System.Windows.Forms.RadioButton
+    Public WithEvents optAlaraCalc1 As System.Windows.Forms.RadioButton
+    Public WithEvents grpAlaraInitial As System.Windows.Forms.GroupBox
+    Public WithEvents txtAlaraInput2 As System.Windows.Forms.TextBox
+    Public WithEvents txtAlaraInput1 As System.Windows.Forms.TextBox
+    Public WithEvents lblAlaraInput2 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraInputUnits2 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraInput1 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraInputUnits1 As System.Windows.Forms.Label
+    Public WithEvents cmdCalculateAlara As System.Windows.Forms.Button
+    Public WithEvents cboAlaraIsotopes As System.Windows.Forms.ComboBox
+    Public WithEvents lblAlaraIsotopes As System.Windows.Forms.Label
+    Public WithEvents cboAlaraDoseRateUnits As System.Windows.Forms.ComboBox
+    Public WithEvents Label62 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraOutput As System.Windows.Forms.Label
+    Public WithEvents txtAlaraAnswer As System.Windows.Forms.TextBox
+    Public WithEvents lblAlaraOutputUnits As System.Windows.Forms.Label
+    Public WithEvents cmdExitAlara As System.Windows.Forms.Button
+    Public WithEvents cboAlaraTimeUnits As System.Windows.Forms.ComboBox
+    Public WithEvents Label51 As System.Windows.Forms.Label
+    Public WithEvents optAlaraCalc3 As System.Windows.Forms.RadioButton
+    Public WithEvents optAlaraCalc2 As System.Windows.Forms.RadioButton
+    Public WithEvents optAlaraCalc5 As System.Windows.Forms.RadioButton
+    Public WithEvents optAlaraCalc4 As System.Windows.Forms.RadioButton
+    Public WithEvents txtAlaraKnownDistance As System.Windows.Forms.TextBox
+    Public WithEvents Label68 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraKnownDistanceUnits As System.Windows.Forms.Label
+    Public WithEvents txtAlaraKnownDoseRate As System.Windows.Forms.TextBox
+    Public WithEvents Label66 As System.Windows.Forms.Label
+    Public WithEvents lblAlaraKnownDoseRateUnits As System.Windows.Forms.Label
+    Public WithEvents cboAlaraDoseLimitUnits As System.Windows.Forms.ComboBox
+    Public WithEvents lblAlaraDose As System.Windows.Forms.Label
+    Friend WithEvents mnuSkins As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuVista As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPhantom As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRoman As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGloss As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuMac As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuViol As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGlass As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAqua As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNone As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBlue As System.Windows.Forms.MenuItem
+
+End Class

@@ -1,0 +1,66 @@
+Partial Friend Class frmRad
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _optGramConvert_1 As System.Windows.Forms.RadioButton
+	Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+	Public WithEvents _optNumIsotopes_0 As System.Windows.Forms.RadioButton
+	Public WithEvents _optNumIsotopes_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _optNumIsotopes_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optNumIsotopes_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _optNumIsotopes_4 As System.Windows.Forms.RadioButton
+	Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+	Public WithEvents cmdExitShield As System.Windows.Forms.Button
+	Public WithEvents _tabRad_TabPage5 As System.Windows.Forms.TabPage
+	Public WithEvents tabRad As System.Windows.Forms.TabControl
+	Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents Option1 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents Option2 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents optGramConvert As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents optGroup As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents optNumIsotopes As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents mnuSpace1 As System.Windows.Forms.MenuItem
+	Public WithEvents mnuExit As System.Windows.Forms.MenuItem
+	Public WithEvents mnuFile As System.Windows.Forms.MenuItem
+	Public WithEvents mnuHelp2 As System.Windows.Forms.MenuItem
+	Public WithEvents mnuHelp3 As System.Windows.Forms.MenuItem
+	Public WithEvents mnuAbout As System.Windows.Forms.MenuItem
+	Public WithEvents mnuHelp As System.Windows.Forms.MenuItem
+	Public WithEvents mnuFormat As System.Windows.Forms.MenuItem
+	Friend WithEvents Label13 As System.Windows.Forms.Label
+	Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+	Friend WithEvents _tabRad_TabPage8 As System.Windows.Forms.TabPage
+	Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+	Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+	Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+	Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+	Public WithEvents Label10 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
+	Public WithEvents Label2 As System.Windows.Forms.Label
+	Public WithEvents lblActivityOutput As System.Windows.Forms.Label
+	Public WithEvents lblActivityInput As System.Windows.Forms.Label
+	Public WithEvents _Label1_2 As System.Windows.Forms.Label
+	Public WithEvents txtOutputActivity As System.Windows.Forms.TextBox
+	Public WithEvents lstOutputActivity As System.Windows.Forms.ListBox
+	Public WithEvents lstInputActivity As System.Windows.Forms.ListBox
+	Public WithEvents SScmdExitActivity As System.Windows.Forms.Button
+	Public WithEvents SScmdExitDose As System.Windows.Forms.Button
+	Public WithEvents txtOutputDose As System.Windows.Forms.TextBox
+	Public WithEvents lstOutputDose As System.Windows.Forms.ListBox
+	Public WithEvents lstInputDose As System.Windows.Forms.ListBox
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents Label5 As System.Windows.Forms.Label
+	Public WithEvents Label6 As System.Windows.Forms.Label
+	Public WithEvents lblOutputDose As System.Windows.Forms.Label
+	Public WithEvents lblInputDose As System.Windows.Forms.Label
+	Public WithEvents _Label1_0 As System.Windows.Forms.Label
+	Public WithEvents Image6 As System.Windows.Forms.PictureBox
+	Public WithEvents SScmdExitAbsorbed As System.Windows.Forms.Button
+	Public WithEvents txtOutputAbsorbed As System.Windows.Forms.TextBox
+	Public WithEvents lstOutputAbsorbed As System.Windows.Forms.ListBox
+	Public WithEvents lstInputAbsorbed As System.Windows.Forms.ListBox
+	Public WithEvents Label9 As System.Windows.Forms.Label
+	Public WithEvents Label11 As System.Windows.Forms.Label
+	Public WithEvents Label12 As System.Windows.Forms.Label
+	Public WithEvents lblOutputAbsorbed As System.Windows.Forms.Label
+#End Region 
+End Class
