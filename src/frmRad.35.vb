@@ -124,4 +124,54 @@ Partial Friend Class frmRad
         End If
     End Sub
 
+    ''' <summary>
+    ''' Time for the activity in txtOrigActTD to fall to txtDesActTD, t = T·ln(A0/A)/ln 2, shown in
+    ''' txtAnswerTD in the unit of cboOutputUnitsTD, and the date reached, counting from now, in
+    ''' txtDateAnswerTD. While an entry is missing or invalid both answers stay empty.
+    ''' </summary>
+    Private Sub TimeToDecayTD()
+        txtAnswerTD.Text = ""
+        txtDateAnswerTD.Text = ""
+        If Not (IsNumeric(txtOrigActTD.Text) And IsNumeric(txtDesActTD.Text) And IsNumeric(txtHLifeTD.Text)) Then Exit Sub
+        dblOrigActTD = CDbl(txtOrigActTD.Text)
+        dblDesActTD = CDbl(txtDesActTD.Text)
+        dblHLifeTD = CDbl(txtHLifeTD.Text)
+        If dblOrigActTD <= 0 Or dblDesActTD <= 0 Or dblHLifeTD <= 0 Or dblDesActTD >= dblOrigActTD Then Exit Sub
+        If chkOtherTD.Checked Then
+            For Each optTime As RadioButton In New RadioButton() {optTimeTD0, optTimeTD1, optTimeTD2, optTimeTD3, optTimeTD4, optTimeTD5}
+                If optTime.Checked Then dblHLifeTDTimeConvertTD = DaysPerUnitTD(optTime.Text)
+            Next
+        Else
+            dblHLifeTDTimeConvertTD = DaysPerUnitTD(lblHLifeTD.Text)
+        End If
+        dblOutputTimeConvertTD = DaysPerUnitTD(cboOutputUnitsTD.Text)
+        ' Time in days, then in the output unit.
+        dblTimeToDecayTD = dblHLifeTD * dblHLifeTDTimeConvertTD * System.Math.Log(dblOrigActTD / dblDesActTD) / System.Math.Log(2)
+        dblOutputTD = dblTimeToDecayTD / dblOutputTimeConvertTD
+        txtAnswerTD.Text = MyDisplay(dblOutputTD)
+        If dblTimeToDecayTD < (Date.MaxValue - Now).TotalDays Then
+            txtDateAnswerTD.Text = CStr(Now.AddDays(dblTimeToDecayTD))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Days in one of the time units of the timed-decay tab; days when the text names none.
+    ''' </summary>
+    Private Function DaysPerUnitTD(ByVal strUnit As String) As Double
+        Select Case strUnit
+            Case "Years"
+                DaysPerUnitTD = 365.25
+            Case "Months"
+                DaysPerUnitTD = 365.25 / 12
+            Case "Hours"
+                DaysPerUnitTD = 1 / 24
+            Case "Minutes"
+                DaysPerUnitTD = 1 / 1440
+            Case "Seconds"
+                DaysPerUnitTD = 1 / 86400
+            Case Else
+                DaysPerUnitTD = 1
+        End Select
+    End Function
+
 End Class

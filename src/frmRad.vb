@@ -70,6 +70,37 @@ Partial Friend Class frmRad
 
 #Region "Upgrade Support "
     ''' <summary>
+    ''' The first frmRad created becomes the default instance, as in frmCalculations.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New()
+        If m_vb6FormDefInstance Is Nothing Then
+            If m_InitializingDefInstance Then
+                m_vb6FormDefInstance = Me
+            Else
+                Try
+                    'For the start-up form, the first instance created is the default instance.
+                    If System.Reflection.Assembly.GetExecutingAssembly.EntryPoint.DeclaringType Is Me.GetType Then
+                        m_vb6FormDefInstance = Me
+                    End If
+                Catch
+                End Try
+            End If
+        End If
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+    ''' <summary>
     ''' Shared, so a single value serves every frmRad instance in the application domain, unlike the
     ''' per-instance fields below.
     ''' </summary>
@@ -583,6 +614,11 @@ Partial Friend Class frmRad
     ''' form.
     ''' </summary>
     Dim intDecayRowCount As Integer
+    ''' <summary>
+    ''' Row and column counters of the loops that format the header rows.
+    ''' </summary>
+    Dim intDecayRow As Integer
+    Dim intDecayCol As Integer
 
 #End Region
 #Region "Gamma Excel Variables"
