@@ -284,16 +284,16 @@ errHandler:
 				lblPuTotal.Text = "Grams of Plutonium"
 				lblCalcGrams.Text = "Calculated Grams"
 				
-				txtGramAnswer1.Text = ""
-				txtGramAnswer2.Text = ""
-				txtGramAnswer3.Text = ""
-				txtGramAnswer4.Text = ""
-				txtGramAnswer5.Text = ""
 				txtEnterGram1.Text = ""
 				txtEnterGram2.Text = ""
 				txtEnterGram3.Text = ""
 				txtEnterGram4.Text = ""
 				txtEnterGram5.Text = ""
+				txtGramAnswer1.Text = ""
+				txtGramAnswer2.Text = ""
+				txtGramAnswer3.Text = ""
+				txtGramAnswer4.Text = ""
+				txtGramAnswer5.Text = ""
 				txtUTotal.Text = ""
 				txtPuTotal.Text = ""
 				
@@ -315,16 +315,16 @@ errHandler:
                 lblPuTotal.Text = cboGramUnits.Text & " of Plutonium"
                 lblCalcGrams.Text = "Calculated " & cboGramUnits.Text
 
-				txtGramAnswer1.Text = ""
-				txtGramAnswer2.Text = ""
-				txtGramAnswer3.Text = ""
-				txtGramAnswer4.Text = ""
-				txtGramAnswer5.Text = ""
 				txtEnterGram1.Text = ""
 				txtEnterGram2.Text = ""
 				txtEnterGram3.Text = ""
 				txtEnterGram4.Text = ""
 				txtEnterGram5.Text = ""
+				txtGramAnswer1.Text = ""
+				txtGramAnswer2.Text = ""
+				txtGramAnswer3.Text = ""
+				txtGramAnswer4.Text = ""
+				txtGramAnswer5.Text = ""
 				txtUTotal.Text = ""
 				txtPuTotal.Text = ""
 				
@@ -449,16 +449,16 @@ errHandler:
 				
 				' The boxes are cleared after the selections change, so anything written in
 				' response to those changes is wiped.
-				txtGramAnswer1.Text = ""
-				txtGramAnswer2.Text = ""
-				txtGramAnswer3.Text = ""
-				txtGramAnswer4.Text = ""
-				txtGramAnswer5.Text = ""
 				txtEnterGram1.Text = ""
 				txtEnterGram2.Text = ""
 				txtEnterGram3.Text = ""
 				txtEnterGram4.Text = ""
 				txtEnterGram5.Text = ""
+				txtGramAnswer1.Text = ""
+				txtGramAnswer2.Text = ""
+				txtGramAnswer3.Text = ""
+				txtGramAnswer4.Text = ""
+				txtGramAnswer5.Text = ""
 				txtUTotal.Text = ""
 				txtPuTotal.Text = ""
 				
@@ -517,16 +517,16 @@ errHandler:
 				cboGramIsotope4.SelectedIndex = 3
 				cboGramIsotope5.SelectedIndex = 4
 				
-				txtGramAnswer1.Text = ""
-				txtGramAnswer2.Text = ""
-				txtGramAnswer3.Text = ""
-				txtGramAnswer4.Text = ""
-				txtGramAnswer5.Text = ""
 				txtEnterGram1.Text = ""
 				txtEnterGram2.Text = ""
 				txtEnterGram3.Text = ""
 				txtEnterGram4.Text = ""
 				txtEnterGram5.Text = ""
+				txtGramAnswer1.Text = ""
+				txtGramAnswer2.Text = ""
+				txtGramAnswer3.Text = ""
+				txtGramAnswer4.Text = ""
+				txtGramAnswer5.Text = ""
 				txtUTotal.Text = ""
 				txtPuTotal.Text = ""
 				
@@ -612,16 +612,16 @@ errHandler:
 				cboGramIsotope4.SelectedIndex = 6
 				cboGramIsotope5.SelectedIndex = 7
 				
-				txtGramAnswer1.Text = ""
-				txtGramAnswer2.Text = ""
-				txtGramAnswer3.Text = ""
-				txtGramAnswer4.Text = ""
-				txtGramAnswer5.Text = ""
 				txtEnterGram1.Text = ""
 				txtEnterGram2.Text = ""
 				txtEnterGram3.Text = ""
 				txtEnterGram4.Text = ""
 				txtEnterGram5.Text = ""
+				txtGramAnswer1.Text = ""
+				txtGramAnswer2.Text = ""
+				txtGramAnswer3.Text = ""
+				txtGramAnswer4.Text = ""
+				txtGramAnswer5.Text = ""
 				txtUTotal.Text = ""
 				txtPuTotal.Text = ""
 				

@@ -31,8 +31,8 @@ Partial Friend Class frmRad
                 txtGramAnswer1.Visible = True : txtGramAnswer2.Visible = False : txtGramAnswer3.Visible = False : txtGramAnswer4.Visible = False : txtGramAnswer5.Visible = False
                 lblGramAnswer1.Visible = True : lblGramAnswer2.Visible = False : lblGramAnswer3.Visible = False : lblGramAnswer4.Visible = False : lblGramAnswer5.Visible = False
                 lblGramIsotopes.Text = "Select Isotope" : lblGramTotal.Visible = False
-                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtEnterGram1.Text = "" : txtEnterGram2.Text = "" : txtEnterGram3.Text = "" : txtEnterGram4.Text = "" : txtEnterGram5.Text = ""
+                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtUTotal.Text = "" : txtPuTotal.Text = ""
             ElseIf optNumIsotopes(1).Checked Then 
                 cboGramIsotope1.Visible = True : cboGramIsotope2.Visible = True : cboGramIsotope3.Visible = False : cboGramIsotope4.Visible = False : cboGramIsotope5.Visible = False
@@ -41,8 +41,8 @@ Partial Friend Class frmRad
                 txtGramAnswer1.Visible = True : txtGramAnswer2.Visible = True : txtGramAnswer3.Visible = False : txtGramAnswer4.Visible = False : txtGramAnswer5.Visible = False
                 lblGramAnswer1.Visible = True : lblGramAnswer2.Visible = True : lblGramAnswer3.Visible = False : lblGramAnswer4.Visible = False : lblGramAnswer5.Visible = False
                 lblGramIsotopes.Text = "Select Isotopes" : lblGramTotal.Visible = True
-                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtEnterGram1.Text = "" : txtEnterGram2.Text = "" : txtEnterGram3.Text = "" : txtEnterGram4.Text = "" : txtEnterGram5.Text = ""
+                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtUTotal.Text = "" : txtPuTotal.Text = ""
             ElseIf optNumIsotopes(2).Checked Then 
                 cboGramIsotope1.Visible = True : cboGramIsotope2.Visible = True : cboGramIsotope3.Visible = True : cboGramIsotope4.Visible = False : cboGramIsotope5.Visible = False
@@ -51,8 +51,8 @@ Partial Friend Class frmRad
                 txtGramAnswer1.Visible = True : txtGramAnswer2.Visible = True : txtGramAnswer3.Visible = True : txtGramAnswer4.Visible = False : txtGramAnswer5.Visible = False
                 lblGramAnswer1.Visible = True : lblGramAnswer2.Visible = True : lblGramAnswer3.Visible = True : lblGramAnswer4.Visible = False : lblGramAnswer5.Visible = False
                 lblGramIsotopes.Text = "Select Isotopes" : lblGramTotal.Visible = True
-                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtEnterGram1.Text = "" : txtEnterGram2.Text = "" : txtEnterGram3.Text = "" : txtEnterGram4.Text = "" : txtEnterGram5.Text = ""
+                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtUTotal.Text = "" : txtPuTotal.Text = ""
             ElseIf optNumIsotopes(3).Checked Then 
                 cboGramIsotope1.Visible = True : cboGramIsotope2.Visible = True : cboGramIsotope3.Visible = True : cboGramIsotope4.Visible = True : cboGramIsotope5.Visible = False
@@ -61,8 +61,8 @@ Partial Friend Class frmRad
                 txtGramAnswer1.Visible = True : txtGramAnswer2.Visible = True : txtGramAnswer3.Visible = True : txtGramAnswer4.Visible = True : txtGramAnswer5.Visible = False
                 lblGramAnswer1.Visible = True : lblGramAnswer2.Visible = True : lblGramAnswer3.Visible = True : lblGramAnswer4.Visible = True : lblGramAnswer5.Visible = False
                 lblGramIsotopes.Text = "Select Isotopes" : lblGramTotal.Visible = True
-                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtEnterGram1.Text = "" : txtEnterGram2.Text = "" : txtEnterGram3.Text = "" : txtEnterGram4.Text = "" : txtEnterGram5.Text = ""
+                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtUTotal.Text = "" : txtPuTotal.Text = ""
             ElseIf optNumIsotopes(4).Checked Then 
                 cboGramIsotope1.Visible = True : cboGramIsotope2.Visible = True : cboGramIsotope3.Visible = True : cboGramIsotope4.Visible = True : cboGramIsotope5.Visible = True
@@ -70,9 +70,9 @@ Partial Friend Class frmRad
                 lblEnterGrams1.Visible = True : lblEnterGrams2.Visible = True : lblEnterGrams3.Visible = True : lblEnterGrams4.Visible = True : lblEnterGrams5.Visible = True
                 txtGramAnswer1.Visible = True : txtGramAnswer2.Visible = True : txtGramAnswer3.Visible = True : txtGramAnswer4.Visible = True : txtGramAnswer5.Visible = True
                 lblGramAnswer1.Visible = True : lblGramAnswer2.Visible = True : lblGramAnswer3.Visible = True : lblGramAnswer4.Visible = True : lblGramAnswer5.Visible = True
-                lblGramIsotopes.Text = "Select Isotopes"
-                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
+                lblGramIsotopes.Text = "Select Isotopes" : lblGramTotal.Visible = True
                 txtEnterGram1.Text = "" : txtEnterGram2.Text = "" : txtEnterGram3.Text = "" : txtEnterGram4.Text = "" : txtEnterGram5.Text = ""
+                txtGramAnswer1.Text = "" : txtGramAnswer2.Text = "" : txtGramAnswer3.Text = "" : txtGramAnswer4.Text = "" : txtGramAnswer5.Text = ""
                 txtUTotal.Text = "" : txtPuTotal.Text = ""
 				
             Else 
@@ -462,7 +462,7 @@ L0:
 	
 	Private Sub txtCalcDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtCalcDate.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = ValiText(KeyAscii, "", True)
+        KeyAscii = ValiText(KeyAscii, "0123456789/-." & Chr(127) & vbBack, True)
         txtNewActivity.Text = ""
         If KeyAscii = 0 Then
             eventArgs.Handled = True

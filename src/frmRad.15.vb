@@ -20,7 +20,7 @@ Partial Friend Class frmRad
 	Public WithEvents txtEnterGram1 As System.Windows.Forms.TextBox
 	Public WithEvents cboGramUnits As System.Windows.Forms.ComboBox
 	
-	Private Sub txtEnterGram1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram1.TextChanged
 		On Error GoTo ErrorHandler
 		Dim sGramUnitSort As String
 		Dim sGramIsoSort, sGramNumSort As String
@@ -191,43 +191,43 @@ ErrorHandler:
 		End If
 	End Sub
 	
-	Private Sub txtEnterGram1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram1.Enter
 		'Allows for auto highlight of text in text box
 		txtEnterGram1.SelectionStart = 0
 		txtEnterGram1.SelectionLength = Len(txtEnterGram1.Text)
 	End Sub
 	
-	Private Sub txtEnterGram1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub txtEnterGram1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterGram1.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
 	End Sub
 	
-	Private Sub txtEnterGram2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram2.Enter
 		'Allows for auto highlight of text in text box
 		txtEnterGram2.SelectionStart = 0
 		txtEnterGram2.SelectionLength = Len(txtEnterGram2.Text)
 	End Sub
 	
-	Private Sub txtEnterGram2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub txtEnterGram2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterGram2.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
 	End Sub
 	
-	Private Sub txtEnterGram3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram3.Enter
 		'Allows for auto highlight of text in text box
 		txtEnterGram3.SelectionStart = 0
 		txtEnterGram3.SelectionLength = Len(txtEnterGram3.Text)
 	End Sub
 	
-	Private Sub txtEnterGram3_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub txtEnterGram3_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterGram3.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -251,7 +251,7 @@ ErrorHandler:
 	
 	Private Sub txtEnterCurrent_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterCurrent.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -259,7 +259,7 @@ ErrorHandler:
 	
 	Private Sub txtTubeDose_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTubeDose.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -267,7 +267,7 @@ ErrorHandler:
 	
 	Private Sub txtTubeDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTubeDistance.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -275,7 +275,7 @@ ErrorHandler:
 	
 	Private Sub txtTubeKV_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTubeKV.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -283,7 +283,7 @@ ErrorHandler:
 	
 	Private Sub txtEnterVoltage_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterVoltage.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -291,7 +291,7 @@ ErrorHandler:
 	
 	Private Sub txtXrayEnterDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtXrayEnterDistance.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -299,7 +299,7 @@ ErrorHandler:
 	
 	Private Sub txtXrayShieldThickness2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtXrayShieldThickness2.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -307,7 +307,7 @@ ErrorHandler:
 	
 	Private Sub txtBremEnterActivity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtBremEnterActivity.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -315,7 +315,7 @@ ErrorHandler:
 	
 	Private Sub txtBremEnterDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtBremEnterDistance.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -323,7 +323,7 @@ ErrorHandler:
 	
 	Private Sub txtBetaShieldThickness_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtBetaShieldThickness.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -331,35 +331,35 @@ ErrorHandler:
 	
 	Private Sub txtXRayShieldThickness_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtXRayShieldThickness.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
 	End Sub
 	
-	Private Sub txtEnterGram4_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram4_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram4.Enter
 		'Allows for auto highlight of text in text box
 		txtEnterGram4.SelectionStart = 0
 		txtEnterGram4.SelectionLength = Len(txtEnterGram4.Text)
 	End Sub
 	
-	Private Sub txtEnterGram4_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub txtEnterGram4_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterGram4.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
 	End Sub
 	
-	Private Sub txtEnterGram5_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram5_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram5.Enter
 		'Allows for auto highlight of text in text box
 		txtEnterGram5.SelectionStart = 0
 		txtEnterGram5.SelectionLength = Len(txtEnterGram5.Text)
 	End Sub
 	
-	Private Sub txtEnterGram5_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub txtEnterGram5_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterGram5.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If

@@ -13,7 +13,7 @@ Partial Friend Class frmRad
 	''' both totals from the stored values of all five rows. Any parse or overflow error jumps to
 	''' ErrorHandler.
 	''' </summary>
-	Private Sub txtEnterGram2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram2.TextChanged
 		
 		On Error GoTo ErrorHandler
 		
@@ -198,7 +198,7 @@ ErrorHandler:
 	''' Same steps as the row 2 handler, applied to row 3. Both handlers share the unit box, the
 	''' option buttons and the totals, so each edit re-sums every row.
 	''' </summary>
-	Private Sub txtEnterGram3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEnterGram3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram3.TextChanged
 		
 		On Error GoTo ErrorHandler
 		

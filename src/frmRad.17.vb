@@ -5,7 +5,7 @@ Partial Friend Class frmRad
     Public WithEvents cboGramIsotope5 As System.Windows.Forms.ComboBox
     Public WithEvents cboGramIsotope4 As System.Windows.Forms.ComboBox
 
-    Private Sub txtEnterGram4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub txtEnterGram4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram4.TextChanged
         On Error GoTo err_Keypress
         Select Case cboGramUnits.Text
             Case "pCi"
@@ -159,7 +159,7 @@ err_Keypress:
         Else
         End If
     End Sub
-    Private Sub txtEnterGram5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub txtEnterGram5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEnterGram5.TextChanged
         On Error GoTo err_Keypress
         Select Case cboGramUnits.Text
             Case "pCi"
@@ -314,27 +314,27 @@ err_Keypress:
         End If
     End Sub
 
-    Private Sub txtGramAnswer1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGramAnswer1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtGramAnswer1.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         KeyAscii = ValiText(KeyAscii, "", True)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub
-    Private Sub txtGramAnswer2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGramAnswer2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtGramAnswer2.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         KeyAscii = ValiText(KeyAscii, "", True)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub
-    Private Sub txtGramAnswer3_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
-        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = ValiText(KeyAscii, "Chr(3) & Chr(16) & Chr(18)", True)
-        If KeyAscii = 0 Then eventArgs.Handled = True
-    End Sub
-    Private Sub txtGramAnswer4_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGramAnswer3_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtGramAnswer3.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         KeyAscii = ValiText(KeyAscii, "", True)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub
-    Private Sub txtGramAnswer5_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtGramAnswer4_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtGramAnswer4.KeyPress
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+        KeyAscii = ValiText(KeyAscii, "", True)
+        If KeyAscii = 0 Then eventArgs.Handled = True
+    End Sub
+    Private Sub txtGramAnswer5_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtGramAnswer5.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         KeyAscii = ValiText(KeyAscii, "", True)
         If KeyAscii = 0 Then eventArgs.Handled = True
@@ -358,7 +358,7 @@ err_Keypress:
     End Sub
     Private Sub txtHLife_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtHLife.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = ValiText(KeyAscii, "", True)
+        KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
         txtNewActivity.Text = ""
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub

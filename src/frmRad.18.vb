@@ -493,7 +493,7 @@ ErrHandler:
 
     Private Sub txtInputAbsorbed_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtInputAbsorbed.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        KeyAscii = ValiText(KeyAscii, "", True)
+        KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
         If KeyAscii = 0 Then
             eventArgs.Handled = True
         End If

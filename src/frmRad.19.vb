@@ -12,7 +12,7 @@ End Sub
 
 Private Sub txtInputActivity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtInputActivity.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-	KeyAscii = ValiText(KeyAscii, "", True)
+	KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 	If KeyAscii = 0 Then
 		eventArgs.Handled = True
 	End If
@@ -20,7 +20,7 @@ End Sub
 
 Private Sub txtInputDose_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInputDose.KeyPress
     Dim strValidEntries As String
-    strValidEntries = ""
+    strValidEntries = "0123456789.Ee-" & Chr(127) & vbBack
     If InStr(strValidEntries, e.KeyChar) = 0 Then
         e.Handled = True
     End If
@@ -215,7 +215,7 @@ NextStatement:
 
     Private Sub txtInputMisc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtInputMisc.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-	KeyAscii = ValiText(KeyAscii, "", True)
+	KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 	If KeyAscii = 0 Then
 		eventArgs.Handled = True
 	End If
@@ -237,7 +237,7 @@ End Sub
 
 Private Sub txtOrigTime_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtOrigTime.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-	KeyAscii = ValiText(KeyAscii, "", True)
+	KeyAscii = ValiText(KeyAscii, "0123456789AMPamp: " & Chr(127) & Chr(1) & Chr(3) & Chr(22) & Chr(24), True)
 	Me.txtNewActivity.Text = ""
 	If KeyAscii = 0 Then
 		eventArgs.Handled = True
@@ -259,7 +259,7 @@ End Sub
 
 Private Sub txtOrigAct_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtOrigAct.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-	KeyAscii = ValiText(KeyAscii, "", True)
+	KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 	Me.txtNewActivity.Text = ""
 	If KeyAscii = 0 Then
 		eventArgs.Handled = True
@@ -268,7 +268,7 @@ End Sub
 
 Private Sub txtOrigDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtOrigDate.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-	KeyAscii = ValiText(KeyAscii, "", True)
+	KeyAscii = ValiText(KeyAscii, "0123456789/-." & Chr(127) & vbBack, True)
 	Me.txtNewActivity.Text = ""
 	If KeyAscii = 0 Then
 		eventArgs.Handled = True
@@ -307,7 +307,7 @@ Private Sub txtOutputMisc_KeyPress(ByVal eventSender As System.Object, ByVal eve
 	End If
 End Sub
 
-Private Sub txtPuTotal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+Private Sub txtPuTotal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtPuTotal.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 	KeyAscii = ValiText(KeyAscii, "", True)
 	If KeyAscii = 0 Then
@@ -315,7 +315,7 @@ Private Sub txtPuTotal_KeyPress(ByVal eventSender As System.Object, ByVal eventA
 	End If
 End Sub
 
-Private Sub txtUTotal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+Private Sub txtUTotal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtUTotal.KeyPress
 	Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 	KeyAscii = ValiText(KeyAscii, "", True)
 	If KeyAscii = 0 Then

@@ -252,7 +252,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEntry1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEntry1.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -260,7 +260,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEntry2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEntry2.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -268,7 +268,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEntry3_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEntry3.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -629,7 +629,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEnterDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterDistance.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -637,7 +637,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEnterActivity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterActivity.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -645,7 +645,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtShieldThickness_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtShieldThickness.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If

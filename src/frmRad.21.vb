@@ -12,9 +12,8 @@ Inherits System.Windows.Forms.Form
         'Display the revived answer
         Const cUnranged As String = "Overflow"
         MyDisplay = CStr(dResult)
-        ' Standard applies only when optPlaces0 is also checked. optFormat0 with optPlaces1 gets
-        ' the CStr text.
-        If fFormat.optFormat0.Checked And fFormat.optPlaces0.Checked Then
+        ' Automatic ignores the places options, which only Decimal uses.
+        If fFormat.optFormat0.Checked Then
             'Standard
             If dResult > 9999 Or dResult < 0.001 Then
                 ' Zero and negative results also land here because they are below 0.001. For

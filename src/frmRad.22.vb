@@ -614,7 +614,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEnterBetaActivity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterBetaActivity.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If
@@ -622,7 +622,7 @@ Partial Friend Class frmRad
 	
 	Private Sub txtEnterBetaDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterBetaDistance.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		KeyAscii = ValiText(KeyAscii, "", True)
+		KeyAscii = ValiText(KeyAscii, "0123456789.Ee-" & Chr(127) & vbBack, True)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
 		End If

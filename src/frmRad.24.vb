@@ -103,7 +103,8 @@ Partial Friend Class frmRad
                 lblCiTU.Text = "Bq U/kg U"
                 lblRatioU234.Text = "Bq U-234 / Bq U-238"
                 lblRatioU235.Text = "Bq U-235 / Bq U-238"
-                dblUnitsConverter = 1
+                ' The specific activities are per kg, the mass concentrations per L in g.
+                dblUnitsConverter = 0.001
                 txtDensity.Text = "1.0"
                 txtDensity.ForeColor = System.Drawing.Color.Black
                 txtDensity.BackColor = System.Drawing.Color.White

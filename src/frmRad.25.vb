@@ -174,17 +174,14 @@ Partial Friend Class frmRad
 			dblCounter = dblCounter + 0.01
 		Next
 		dblCalcNumber = dblRatio3
+		dblEnrichmentFound = 0
 		
 		' Linear search over the table built above. The ratio rises with enrichment, so only one
 		' pair of neighbours can bracket the value. A value between two entries resolves to the
 		' nearer one, so the result is always a multiple of the 0.01 percent step.
 		For intIndex2 = 0 To 9998 'this is the magic, this is kind of a hokey/sloppy way to determine the enrichment without an inversion technique
 			Select Case intIndex2
-				Case 0
-					If dblCalcNumber = dblRatio(intIndex2) Then
-						dblEnrichmentFound = dblEnrichment(intIndex2) : Exit For
-					End If
-				Case Is > 0
+				Case Is >= 0
 					If dblCalcNumber = dblRatio(intIndex2) Then 'if the ratio is exactly the ratio we want, we are done
 						dblEnrichmentFound = dblEnrichment(intIndex2) : Exit For
 					ElseIf dblCalcNumber > dblRatio(intIndex2) And dblCalcNumber < dblRatio(intIndex2 + 1) Then 'if calcNumber is inbetween two consecutive enrichments

@@ -172,7 +172,7 @@ Partial Friend Class frmRad
     Private Sub txtAlaraKnownDoseRate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAlaraKnownDoseRate.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -181,7 +181,7 @@ Partial Friend Class frmRad
     Private Sub txtAlaraKnownDistance_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAlaraKnownDistance.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -190,7 +190,7 @@ Partial Friend Class frmRad
     Private Sub txtAlaraInput1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAlaraInput1.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -199,7 +199,7 @@ Partial Friend Class frmRad
     Private Sub txtAlaraInput2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAlaraInput2.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -208,7 +208,7 @@ Partial Friend Class frmRad
     Private Sub txtAlaraShieldThickness_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtAlaraShieldThickness.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -298,7 +298,7 @@ Partial Friend Class frmRad
     Private Sub txtStatYFact_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatYFact.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -307,7 +307,7 @@ Partial Friend Class frmRad
     Private Sub txtStatSampUnits_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatSampUnits.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -316,7 +316,7 @@ Partial Friend Class frmRad
     Private Sub txtStatEff_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatEff.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -325,7 +325,7 @@ Partial Friend Class frmRad
     Private Sub txtStatSampTime_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatSampTime.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -334,7 +334,7 @@ Partial Friend Class frmRad
     Private Sub txtStatBkgTime_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatBkgTime.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -346,7 +346,7 @@ Partial Friend Class frmRad
     Private Sub txtStatBkg_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtStatBkg.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -373,7 +373,7 @@ Partial Friend Class frmRad
     Private Sub txtScanProbeArea_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtScanProbeArea.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -382,7 +382,7 @@ Partial Friend Class frmRad
     Private Sub txtScanEff_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtScanEff.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -391,7 +391,7 @@ Partial Friend Class frmRad
     Private Sub txtScanDetSpeed_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtScanDetSpeed.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -400,7 +400,7 @@ Partial Friend Class frmRad
     Private Sub txtScanDetWidth_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtScanDetWidth.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True
@@ -409,7 +409,7 @@ Partial Friend Class frmRad
     Private Sub txtScanBkg_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtScanBkg.KeyPress
         Dim strValid As String
 
-        strValid = ""
+        strValid = "0123456789.Ee-" & Chr(127) & vbBack
 
         If InStr(strValid, eventArgs.KeyChar) = 0 Then
             eventArgs.Handled = True

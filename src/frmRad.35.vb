@@ -93,20 +93,20 @@ Partial Friend Class frmRad
 	End Sub
 	
 	Private Sub txtHLifeTD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHLifeTD.KeyPress
-        Dim ValidStuff As String = ""
+        Dim ValidStuff As String = "0123456789.Ee-" & Chr(127) & vbBack
         If InStr(ValidStuff, e.KeyChar) = 0 Then
             e.Handled = True
         End If
     End Sub
 	
 	Private Sub txtOrigActTD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOrigActTD.KeyPress
-        Dim ValidStuff As String = ""
+        Dim ValidStuff As String = "0123456789.Ee-" & Chr(127) & vbBack
         If InStr(ValidStuff, e.KeyChar) = 0 Then
             e.Handled = True
         End If
     End Sub
 	Private Sub txtDesActTD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDesActTD.KeyPress
-        Dim ValidStuff As String = ""
+        Dim ValidStuff As String = "0123456789.Ee-" & Chr(127) & vbBack
         If InStr(ValidStuff, e.KeyChar) = 0 Then
             e.Handled = True
         End If

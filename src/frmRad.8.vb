@@ -4,7 +4,7 @@ Partial Friend Class frmRad
 	Inherits System.Windows.Forms.Form
 	
 
-    Private Sub frmRad_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub frmRad_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
         If Not fFormat Is Nothing Then
             fFormat.Close()
             fFormat.Dispose()

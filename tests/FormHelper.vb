@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Opens the main form as the program does, and types and clicks on it as a user would.
 ''' </summary>
@@ -18,6 +20,7 @@ Friend Module FormHelper
     ''' filter and lands only if it is not rejected.
     ''' </summary>
     Public Sub TypeInto(ByVal box As TextBox, ByVal text As String)
+        ShowPageOf(box)
         box.Focus()
         box.Text = ""
         Dim raise = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -28,7 +31,19 @@ Friend Module FormHelper
         Next
     End Sub
 
+    ''' <summary>
+    ''' Brings the tab pages that hold the control to the front, as a user does before using it.
+    ''' </summary>
+    Public Sub ShowPageOf(ByVal control As Control)
+        Dim parent = control.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
+    End Sub
+
     Public Sub Click(ByVal button As Button)
+        ShowPageOf(button)
         button.PerformClick()
     End Sub
 
