@@ -311,6 +311,8 @@ Partial Friend Class frmRad
 			
 			txtNewActivity.Text = MyDisplay(dHLife)
 			dOldHlife = dHLife
+			' Shown in the time unit that _Option1_* has checked, as its handlers show it.
+			_Option1_0_CheckedChanged(_Option1_0, New System.EventArgs())
 			
 		Else
 		End If

@@ -651,7 +651,4 @@ Partial Friend Class frmRad
 		End If
 	End Sub
 	
-	Public Sub txtHLife_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtHLife.MouseDoubleClick
-		Call DecayHalfLifeUnits()
-	End Sub
 End Class

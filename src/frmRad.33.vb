@@ -7,7 +7,7 @@ Partial Friend Class frmRad
 #Region "Declarations"
     Private Sub chkOtherTD_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOtherTD.CheckedChanged
         If chkOtherTD.Checked Then
-            ' Both visibility checks read the combo before it is hidden below, so they see the
+            ' The visibility check reads the combo before it is hidden below, so it sees the
             ' mode being left. This clears a half-life carried over from a listed isotope.
             If cboIsotopesTD.Visible Then
                 txtHLifeTD.Text = ""
@@ -15,7 +15,8 @@ Partial Friend Class frmRad
 
             grpTimeTD.Visible = True
 
-            If Not cboIsotopesTD.Visible Then
+            ' The unit label follows the time options from now on.
+            If chkOtherTD.Checked Then
                 If optTimeTD0.Checked Then
                     lblHLifeTD.Text = optTimeTD0.Text
                 ElseIf optTimeTD1.Checked Then
