@@ -191,9 +191,9 @@ Partial Friend Class frmRad
 		ElseIf optShieldThickness.Checked Then 
 			
 			If Not IsNumeric(txtAnswer.Text) Or txtAnswer.Text = "" Then
-				lblAnswer.Visible = False
+				lblAnswer1.Visible = False
 			Else
-				lblAnswer.Visible = True
+				lblAnswer1.Visible = True
 				lblAnswer1.Text = "Requires " & txtAnswer.Text & " " & cboShieldThicknessUnits.Text & " of " & cboShieldMaterial.Text
 				lblAnswer3.Text = "Calculated Shield Thickness"
 			End If
