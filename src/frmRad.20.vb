@@ -614,7 +614,8 @@ Partial Friend Class frmRad
 			cboShieldThicknessUnits.Items.Add("Meters")
 			cboShieldThicknessUnits.Items.Add("Feet")
 			txtShieldThickness.Text = ""
-			cboShieldThicknessUnits.SelectedIndex = intShieldThicknessUnitsHolder
+			' A blanket count saved from Lead Blanket is no unit: start from Centimeters then.
+			cboShieldThicknessUnits.SelectedIndex = IIf(intShieldThicknessUnitsHolder < cboShieldThicknessUnits.Items.Count, intShieldThicknessUnitsHolder, 0)
 			lblSelectShieldThicknessUnits.Text = "Select Thickness Units"
 			lblShieldThickness.Text = "Enter Shield Thickness"
 			txtShieldThickness.Text = strShieldThicknessHolder

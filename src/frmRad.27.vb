@@ -3,14 +3,17 @@ Partial Friend Class frmRad
 
     ''' <summary>
     ''' Returns the bremsstrahlung buildup factor for a layer MFP mean free paths thick at the given
-    ''' Energy. It uses the table for the material shown in cboBetaShieldMaterial and interpolates
+    ''' Energy. It uses the table for strShieldMaterial, or when none is given for the material shown
+    ''' in cboBetaShieldMaterial, and interpolates
     ''' bilinearly: rows follow the MFP breakpoints in xEnergy, columns follow the energy
     ''' breakpoints in xRefArray. The result is 1 when MFP is below 0.5 or Energy is below the
     ''' material's first energy column. It is 0 when MFP is at least 10^50 or the material text
     ''' matches no Case. All arrays are local and rebuilt on every call, so intBuildupFlag is the
-    ''' only state that outlives a call.
+    ''' only state that outlives a call. Lead Blanket is lead; Uranium, Water and Concrete, which have
+    ''' no table here, take the table of the material nearest to them in atomic number that has one
+    ''' (Lead, Polyethylene, Aluminum).
     ''' </summary>
-    Private Function InterpolateBremBetaBuildup(ByVal Energy As Double, ByVal MFP As Double) As Double
+    Private Function InterpolateBremBetaBuildup(ByVal Energy As Double, ByVal MFP As Double, Optional ByVal strShieldMaterial As String = "") As Double
         Dim Mu1 As Double
         Dim FLo1 As Double, FLo2 As Double
         Dim Mu2 As Double
@@ -48,14 +51,14 @@ Partial Friend Class frmRad
 
         End If
         ' Else if MFP is normal do it
-        strMaterial = cboBetaShieldMaterial.Text
+        strMaterial = IIf(strShieldMaterial = "", cboBetaShieldMaterial.Text, strShieldMaterial)
 
         ' The material is read from the combo box at call time, so the result follows whatever the
         ' control shows when the call is made. Text that matches none of the Case strings falls
         ' through the Select, which has no Case Else. The function then returns the Double default
         ' of 0 and leaves intBuildupFlag untouched.
         Select Case strMaterial
-            Case "Lead"
+            Case "Lead", "Lead Blanket", "Uranium"
                 ' Lead's energy columns start at 0.02, higher than the 0.015 used for the other
                 ' materials. So for Lead alone, energies from 0.015 up to 0.02 count as below the
                 ' table and return 1.
@@ -1395,7 +1398,7 @@ Partial Friend Class frmRad
                 ' OK, now extrapolate over MFP, then over energy to get final beta
                 InterpolateBremBetaBuildup = FOutLast
                 Exit Function
-            Case "Polyethylene"
+            Case "Polyethylene", "Water"
                 ' Polyethylene shares Wood's 0.015 lower energy limit. Energies below it return 1.
                 If Energy < 0.015 Then
                     FOutLast = 1
@@ -2600,7 +2603,7 @@ Partial Friend Class frmRad
                 ' OK, now extrapolate over MFP, then over energy to get final beta
                 InterpolateBremBetaBuildup = FOutLast
                 Exit Function
-            Case "Aluminum"
+            Case "Aluminum", "Concrete"
                 ' Aluminum's energy columns start at 0.015. Lower energies return 1.
                 If Energy < 0.015 Then
                     FOutLast = 1

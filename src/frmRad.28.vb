@@ -285,8 +285,8 @@ Partial Friend Class frmRad
             dblWorkDistance = (Math.Sqrt(dblKnownDoseRate / dblWorkDoseRate * dblKnownDistance ^ 2) / dblAlaraInputDistanceCF)
 
             ' Here the distance is the result, so the shield check can only run after it is
-            ' solved, unlike the stay-time and dose modes.
-            If dblAlaraShieldThickness > dblWorkDistance Then
+            ' solved, unlike the stay-time and dose modes. Both are compared in cm.
+            If dblAlaraShieldThickness > dblWorkDistance * dblAlaraInputDistanceCF Then
                 MsgBox("Your work distance is inside of the shield. Distance must be equal to or greater than the shield thickness", 48 + 0, "Distance Error")
                 txtAlaraShieldThickness.Focus()
                 txtAlaraAnswer.Text = ""

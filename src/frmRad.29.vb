@@ -162,7 +162,7 @@ Partial Friend Class frmRad
                 dblDRF4 = 0.6400944
                 dblDRFSum = dblDRF1 + dblDRF2 + dblDRF3 + dblDRF4
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.14265) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
-                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.0139) * dblWorkDistance * 0.19234)) * dblSF2 * dblBF2 +
+                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.19234) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2 +
                     dblDRF3 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(1.0922) * dblWorkDistance * 0.00129)) * dblSF3 * dblBF3 +
                     dblDRF4 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(1.4817) * dblWorkDistance * 0.00129)) * dblSF4 * dblBF4
             Case "Co-57"
@@ -170,7 +170,7 @@ Partial Friend Class frmRad
                 dblDRF2 = 0.0014734
                 dblDRFSum = dblDRF1 + dblDRF2
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.12207) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
-                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.0139) * dblWorkDistance * 0.13643)) * dblSF2 * dblBF2
+                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.13643) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2
             Case "Co-58"
                 ' Sum 0.9589195875, giving about 0.160 at 0.511 and 0.840 at 0.810075.
                 dblDRF1 = 0.1533
@@ -199,7 +199,7 @@ Partial Friend Class frmRad
                 dblDRF2 = 0.5659639999999999
                 dblDRFSum = dblDRF1 + dblDRF2
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.511) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
-                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(1.1152) * dblWorkDistance * 0.00129)) * 0.5075 * dblSF2 * dblBF2
+                    dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(1.1152) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2
             Case "Ga-67"
                 ' Six lines summing to 0.119803076. The 0.30022 line is about 0.421 of the weight
                 ' and the 0.18458 line about 0.327.
@@ -607,8 +607,6 @@ Partial Friend Class frmRad
                 dblDRFSum = dblDRF1 + dblDRF2
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.15897) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
                     dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.52896) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2
-                dblAlaraShieldFactor = 0.13194509999999998 * InterpolateMuenAir(0.15897) * System.Math.Exp(-(InterpolateMuenAir(0.15897) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
-                    0.007352543999999999 * InterpolateMuenAir(0.52896) * System.Math.Exp(-(InterpolateMuenAir(0.52896) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2
             Case "I-124"
                 ' Eighteen lines summing to about 0.815917. The 0.602729 line is about 0.465 of
                 ' the weight and the 1.690983 line about 0.225. The first five low-energy lines
@@ -766,10 +764,10 @@ Partial Friend Class frmRad
                 dblDRFSum = dblDRF1
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.66182) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1
             Case "Ba-131"
-                dblDRF1 = 0.00468414
-                dblDRF2 = 0.00911268
-                dblDRF3 = 0.0028895999999999995
-                dblDRF4 = 0.0240196
+                dblDRF1 = 0.0359639
+                dblDRF2 = 0.04300191
+                dblDRF3 = 0.049754225
+                dblDRF4 = 0.217271384
                 dblDRFSum = dblDRF1 + dblDRF2 + dblDRF3 + dblDRF4
                 dblAlaraShieldFactor = dblDRF1 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.1238) * dblWorkDistance * 0.00129)) * dblSF1 * dblBF1 +
                     dblDRF2 / dblDRFSum * System.Math.Exp(-(InterpolateMuenAir(0.21609) * dblWorkDistance * 0.00129)) * dblSF2 * dblBF2 +

@@ -101,6 +101,7 @@ Partial Friend Class frmRad
         cboDistanceUnits.SelectedIndex = 0
         cboActivityUnits3.SelectedIndex = 2
         cboDoseRateUnits.SelectedIndex = 2
+        cboShieldThicknessUnits.SelectedIndex = 0
 
         'INVERSE SQUARE
         cboCalculate.Items.AddRange(New Object() {"Exposure Rate", "Distance"})
@@ -300,31 +301,194 @@ Partial Friend Class frmRad
     End Sub
 #End Region
 
-#Region "Filled by later issues"
+#Region "Shielding"
+    ''' <summary>
+    ''' Line energies (MeV) of each isotope of the gamma calculator, in the order of the terms of
+    ''' CalculateEnergy (dblSF1, dblSF2, ...), as its formulas give them.
+    ''' </summary>
+    Private Shared ReadOnly strGammaLines() As String = {"C-11 0.511", "N-13 0.511", "N-16 2.75 6.128 7.117", "O-15 0.511", "F-18 0.511", "Na-22 0.511 1.27454", "Na-24 1.36855 2.7541", "Ar-41 1.2936 1.66", _
+        "K-40 1.46075", "K-42 1.5247", "Cr-51 0.32007", "Mn-54 0.83481", "Fe-59 0.14265 0.19234 1.09922 1.4817", "Co-57 0.12207 0.13643", _
+        "Co-58 0.511 0.810075", "Co-60 1.17323 1.33251", "Cu-64 0.511 1.34584", "Zn-65 0.511 1.11552", "Ga-67 0.09127 0.09331 0.18458 0.20895 0.30022 0.39353", _
+        "Se-75 0.12112 0.136 0.26465 0.27953 0.40065", "K-81m 0.19046", "Kr-85 0.51398", "Kr-85m 0.1151 0.30447", "Kr-87 0.4027 0.8456 2.5545 2.5577", _
+        "Kr-88 0.166 0.1963 0.3622 0.8348 1.0001 1.5184 1.5298 2.0298 2.0354 2.19584 2.2318 2.3921", _
+        "Kr-89 0.2209 0.35606 0.4975 0.57696 0.5858 0.73839 0.86708 0.90427 1.47276 1.53368 1.6937", _
+        "Rb-81 0.19046 0.44615 0.45676 0.51031 0.511 0.56891 0.83474 0.97715 1.04121 1.3681", "Rb-82 0.511 0.77652 1.39514", "Rb-83 0.52014 0.52964 0.55265", _
+        "Sr-89 0.9092", "Sr-92 0.24156 0.43049 0.95331 1.14235 1.38393", "Y-88 0.898042 1.86063 2.73409 3.21848", "Zr-89 0.90896 1.65728 1.71306 1.74452", _
+        "Zr-95 0.72418 0.75672", "Nb-94 0.7025 0.8711", "Nb-95 0.76582", "Mo-99 0.0405845 0.140511 0.181063 0.366421 0.7395 0.777921", _
+        "Tc-99m 0.01835 0.0206 0.14051", "Ru-103 0.49708", "Pd-103 0.0202 0.0227 0.35745 0.49708", _
+        "Ag-108m 0.02115 0.02215 0.35745 0.49708 0.4337 0.61437 0.72295", "Ag-110m 0.65775 0.70667 0.76393 0.88467 0.93748 1.38427 1.505", _
+        "Cd-109 0.0221 0.02494 0.0255 0.08804", "In-111 0.02315 0.0262 0.17129 0.24535", "Sb-122 0.02504 0.56408 0.69276", _
+        "Sb-124 0.60271 0.35484 0.72278 1.69104 2.0912", "Sb-125 0.03546 0.17629 0.427952 0.46351 0.60077 0.60682 0.63615", _
+        "Te-123m 0.0272 0.02747 0.031 0.159", "Te-127 0.3603 0.4179", "Te-129 0.02777 0.4595 0.4874", "Te-132 0.0285 0.0323 0.04972 0.22816", _
+        "I-123 0.15897 0.52896", _
+        "I-124 0.027202 0.027472 0.030944 0.030995 0.031704 0.602729 0.722786 1.32551 1.3761 1.50947 1.69098 2.03823 2.07877 2.09095 2.23224 2.28323 2.74694 2.98764", _
+        "I-125 0.035492 0.031 0.027202 0.027472", "I-129 0.02946 0.02978 0.0336 0.03958", "I-131 0.28429 0.36448 0.63697", _
+        "Xe-131m 0.02946 0.02978 0.0336 0.16393", "Xe-133 0.03063 0.03097 0.0358 0.081", "Xe-133m 0.02946 0.02978 0.0336 0.2332", "Xe-135 0.24979 0.60818", _
+        "Xe-135m 0.02946 0.02978 0.52681", "Cs-131 0.02946 0.02978 0.0336 0.0344", "Cs-134 0.56326 0.56929 0.60466 0.79576 0.80184", "Cs-137 0.03219 0.66162", _
+        "Ba-131 0.1238 0.21609 0.37325 0.49628", "Ba-133 0.08101 0.27629 0.30271 0.35586 0.3837", "Ba-137m 0.66162", "Ba-140 0.16264 0.30482 0.42369 0.53738", _
+        "La-140 0.328762 0.432493 0.487021 0.751637 0.815772 0.867846 0.91955 0.925189 1.59621 2.5214", "Ce-141 0.0355 0.03603 0.0407 0.14545", _
+        "Ce-144 0.03357 0.03603 0.08012 0.13353", "Pr-144 0.03685 0.03736 0.0422 0.078 0.127 0.315 0.46 0.565 0.61 0.645 1.18 1.26 1.37 1.51", "Pm-147 0.1212", _
+        "Eu-152 0.12178 0.24467 0.3443 0.7789 0.86739 0.964 1.0858 1.11207 1.40808", _
+        "Eu-154 0.1231 0.24804 0.5917 0.7233 0.8506 0.9963 1.0048 1.2748 1.3978 1.5973", "Eu-155 0.04231 0.0487 0.08645 0.10531", "Sm-153 0.06967 0.10318", _
+        "Dy-165 0.0947 0.27976 0.36168 0.63342 0.71533", "Ho-166 0.08057 1.3794 1.58189", _
+        "Yb-169 0.06312 0.09362 0.10978 0.11819 0.13052 0.17721 0.19796 0.26108 0.30774", "Lu-177 0.11295 0.20837", "Re-188 0.15503 0.47799 0.63299", _
+        "W-187 0.06114 0.072 0.13425 0.47957 0.55152 0.61828 0.68574 0.77291", "Ir-192 0.20578 0.29595 0.30844 0.31649 0.46806 0.48454 0.5886 0.6044 0.61245", _
+        "Tl-201 0.13534 0.16743", "Pb-210 0.04652", "Bi-210m 0.07287 0.2657 0.3048 0.6498", "Bi-213 0.2982 0.44046 0.80736 1.10016", _
+        "Ra-223 0.081069 0.083787 0.094247 0.094868 0.09753 0.122319 0.144235 0.154208 0.269463 0.323871 0.338282 0.455033 0.27123 0.40181 0.404853 0.427088 0.83201 0.072873 0.35106", _
+        "Ra-224 0.08107 0.08378 0.241", _
+        "Ra-226 0.08107 0.08378 0.0947 0.18599 0.389 0.60931 0.66545 0.76836 0.80617 0.93406 1.12029 1.15519 1.23811 1.28096 1.37767 1.4015 1.40798 1.50919 1.5385 1.66128 1.76449 1.84744 2.11854 0.0532 0.07711 0.24198 0.29521 0.35192 0.78591", _
+        "Th-228 0.0844 0.13162 0.16637 0.2159", "Th-230 0.06773 0.1436 0.2535", "Th-232 0.059", _
+        "Pa-233 0.075354 0.086814 0.094654 0.098434 0.110421 0.111298 0.114445 0.30034 0.31217 0.34081 0.39862 0.41576", _
+        "U-232 0.0844 0.13162 0.16637 0.2159 0.0577 0.269", "U-235 0.14376 0.16335 0.18572 0.20531", "U-236 0.11275", _
+        "U-238 0.063 0.09467 0.09844 0.111 0.114 0.9985 0.1313 0.15272 0.22725 0.24922 0.29379 0.3695 0.5695 0.69903 0.7059 0.73339 0.74281 0.78627 0.7961 0.8058 0.8315 0.88324 0.89867 0.925 0.946 0.9803 0.1339 1.7377 0.76638 1.00103 1.5105 1.73733 1.8315", _
+        "Np-237 0.08649 0.09229 0.09587 0.108", "Pu-239 0.05162 0.12928 0.37502 0.41369", "Am-241 0.02636 0.05954", _
+        "Cm-243 0.099525 0.103734 0.116244 0.117228 0.120539 0.209753 0.228183 0.277599"}
+
+    ''' <summary>
+    ''' The same for the ALARA calculator, in the order of the terms of CalculateAlaraSF.
+    ''' </summary>
+    Private Shared ReadOnly strAlaraLines() As String = {"C-11 0.511", "N-13 0.511", "N-16 2.75 6.128 7.117", "O-15 0.511", "F-18 0.511", "Na-22 0.511 1.27454", "Na-24 1.36855 2.7541", "Ar-41 1.2936 1.66", _
+        "K-40 1.46705", "K-42 1.5247", "Cr-51 0.32077", "Mn-54 0.83481", "Fe-59 0.14265 0.19234 1.0922 1.4817", "Co-57 0.12207 0.13643", _
+        "Co-58 0.511 0.810075", "Co-60 1.17323 1.33251", "Cu-64 0.511 1.34584", "Zn-65 0.511 1.1152", "Ga-67 0.09127 0.09331 0.18458 0.20895 0.30022 0.39353", _
+        "Se-75 0.12112 0.136 0.26465 0.27953 0.40065", "K-81m 0.19046", "Kr-85 0.5138", "Kr-85m 0.1151 0.30477", "Kr-87 0.4027 0.8456 2.5545 2.5577", _
+        "Kr-88 0.166 0.1963 0.3622 0.8348 1.0001 1.5184 1.5298 2.0298 2.0354 2.19584 2.2318 2.3921", _
+        "Kr-89 0.2209 0.35606 0.4975 0.57696 0.5858 0.73839 0.86708 0.90427 1.47276 1.53368 1.6937", _
+        "Rb-81 0.19046 0.44615 0.45676 0.51031 0.511 0.56891 0.83474 0.97715 1.04121 1.3681", "Rb-82 0.511 0.77652 1.39514", "Rb-83 0.52014 0.52964 0.55265", _
+        "Sr-89 0.9092", "Sr-92 0.24156 0.43049 0.95331 1.14235 1.38393", "Y-88 0.898042 1.86063 2.73409 3.21848", "Zr-89 0.90896 1.65728 1.71306 1.74452", _
+        "Zr-95 0.72418 0.75672", "Nb-94 0.7025 0.8711", "Nb-95 0.76582", "Mo-99 0.0405845 0.140511 0.181063 0.366421 0.7395 0.777921", _
+        "Tc-99m 0.01835 0.0206 0.14051", "Ru-103 0.49708", "Pd-103 0.0202 0.0227 0.345 0.49708", _
+        "Ag-108m 0.02115 0.02215 0.0239 0.0795 0.4337 0.61437 0.72295", "Ag-110m 0.65775 0.70677 0.76393 0.88467 0.93748 1.38427 1.505", _
+        "Cd-109 0.0221 0.02494 0.0255 0.08804", "In-111 0.02315 0.0262 0.17129 0.24535", "Sb-122 0.02504 0.56408 0.69276", _
+        "Sb-124 0.60271 0.35484 0.72278 1.69104 2.0912", "Sb-125 0.03546 0.17629 0.427952 0.46351 0.60077 0.60682 0.63615", _
+        "Te-123m 0.0272 0.02747 0.031 0.159", "Te-127 0.3603 0.4179", "Te-129 0.02777 0.4595 0.4874", "Te-132 0.0285 0.0323 0.04972 0.22816", _
+        "I-123 0.15897 0.52896", _
+        "I-124 0.027202 0.027472 0.030944 0.030995 0.031704 0.602729 0.722786 1.32551 1.3761 1.50947 1.69098 2.03823 2.07877 2.09095 2.23224 2.28323 2.74694 2.98764", _
+        "I-125 0.035492 0.031 0.027202 0.027472", "I-129 0.02946 0.02978 0.0336 0.03958", "I-131 0.28429 0.36448 0.63697", _
+        "Xe-131m 0.02946 0.02978 0.0336 0.16393", "Xe-133 0.03063 0.03097 0.0358 0.081", "Xe-133m 0.02946 0.02978 0.0336 0.2332", "Xe-135 0.24979 0.60818", _
+        "Xe-135m 0.02946 0.02978 0.52681", "Cs-131 0.02946 0.02978 0.0336 0.0344", "Cs-134 0.56326 0.56929 0.60466 0.79576 0.80184", "Cs-137 0.66182", _
+        "Ba-131 0.1238 0.21609 0.37325 0.49628", "Ba-133 0.08101 0.27629 0.30271 0.35586 0.3837", "Ba-137m 0.66162", "Ba-140 0.16264 0.30482 0.42369 0.53738", _
+        "La-140 0.328762 0.432493 0.487021 0.751637 0.815772 0.867846 0.91955 0.925189 1.59621 2.5214", "Ce-141 0.0355 0.03603 0.407 0.14545", _
+        "Ce-144 0.03357 0.03603 0.08012 0.13353", "Pr-144 0.03685 0.03736 0.0422 0.078 0.127 0.315 0.46 0.565 0.61 0.645 1.18 1.26 1.37 1.51", "Pm-147 0.1212", _
+        "Eu-152 0.12178 0.24467 0.3443 0.7789 0.86739 0.964 1.0858 1.11207 1.40808", _
+        "Eu-154 0.1231 0.24804 0.5917 0.7233 0.8506 0.9963 1.0048 1.2748 1.3978 1.5973", "Eu-155 0.04231 0.0487 0.08645 0.10531", "Sm-153 0.06967 0.10318", _
+        "Dy-165 0.0947 0.27976 0.36138 0.63342 0.71533", "Ho-166 0.08057 1.3794 1.58189", _
+        "Yb-169 0.06312 0.09362 0.10978 0.11819 0.13052 0.17721 0.19796 0.26108 0.30774", "Lu-177 0.11295 0.20837", "Re-188 0.15503 0.47799 0.63299", _
+        "W-187 0.06114 0.072 0.13425 0.47957 0.55152 0.61828 0.68574 0.77291", "Ir-192 0.20578 0.29595 0.30844 0.31649 0.46806 0.48454 0.5886 0.6044 0.61245", _
+        "Tl-201 0.13534 0.16743", "Pb-210 0.04652", "Bi-210m 0.07287 0.2657 0.3048 0.6498", "Bi-213 0.2982 0.44046 0.80736 1.10016", _
+        "Ra-224 0.08107 0.08378 0.241", _
+        "Ra-226 0.08107 0.08378 0.0947 0.18599 0.389 0.60931 0.66545 0.76836 0.80617 0.93406 1.12029 1.15519 1.23811 1.28096 1.37767 1.4015 1.40798 1.50919 1.5385 1.66128 1.76449 1.84744 2.11854 0.0532 0.07711 0.24198 0.29521 0.35192 0.78591", _
+        "Th-228 0.0844 0.13162 0.16637 0.2159", "Th-230 0.06773 0.1436 0.2535", "Th-232 0.059", _
+        "Pa-233 0.075354 0.086814 0.094654 0.098434 0.110421 0.111298 0.114445 0.30034 0.31217 0.34081 0.39862 0.41576", _
+        "U-232 0.0844 0.13162 0.16637 0.2159 0.0577 0.269", "U-235 0.14376 0.16335 0.18572 0.20531", "U-236 0.11275", _
+        "U-238 0.063 0.09467 0.09844 0.111 0.114 0.9985 0.1313 0.15272 0.22725 0.24922 0.29379 0.3695 0.5695 0.69903 0.7059 0.73339 0.74281 0.78627 0.7961 0.8058 0.8315 0.88324 0.89867 0.925 0.946 0.9803 0.1339 1.7377 0.76638 1.00103 1.5105 1.73733 1.8315", _
+        "Np-237 0.08649 0.09229 0.09587 0.108", "Pu-238 0.04345 0.0139", "Pu-239 0.05162 0.12928 0.37502 0.41369", "Am-241 0.02636 0.0595412", _
+        "Cm-243 0.099525 0.103734 0.116244 0.117228 0.120539 0.209753 0.228183 0.277599"}
+
+    ''' <summary>
+    ''' Shield and buildup factors of the gamma calculator's isotope behind dblShieldThickness cm of
+    ''' cboShieldMaterial, with the coefficient that optAttenuation or optMassEnergy chooses.
+    ''' </summary>
     Private Sub AddShieldandBuildup()
-        Throw New NotImplementedException("AddShieldandBuildup is filled by the Shielding issue.")
+        SetShieldFactors(strGammaLines, cboIsotopeSelect.Text, cboShieldMaterial.Text, dblShieldThickness, optMassEnergy.Checked, chkUseBuildup.Checked)
     End Sub
 
+    ''' <summary>
+    ''' The same for the ALARA calculator, which has no buildup switch: buildup applies except for
+    ''' Lead Glass, which has no buildup table.
+    ''' </summary>
     Private Sub AddAlaraShieldandBuildup()
-        Throw New NotImplementedException("AddAlaraShieldandBuildup is filled by the Shielding issue.")
+        SetShieldFactors(strAlaraLines, cboAlaraIsotopes.Text, cboAlaraShieldMaterial.Text, dblAlaraShieldThickness, False, cboAlaraShieldMaterial.Text <> "Lead Glass")
     End Sub
+
+    ''' <summary>
+    ''' Sets dblSFn = Exp(-mu·t) and dblBFn, the buildup at mu·t mean free paths, for line n of the
+    ''' isotope; every factor past its last line is set to 1.
+    ''' </summary>
+    Private Sub SetShieldFactors(ByVal strLines() As String, ByVal strIsotope As String, ByVal strMaterial As String, ByVal dblThickness As Double, ByVal blnEnergyAbsorption As Boolean, ByVal blnBuildup As Boolean)
+        Dim strEnergies() As String = New String() {}
+        Dim dblEnergyLine As Double, dblMFP As Double, dblSF As Double, dblBF As Double
+        For Each strEntry As String In strLines
+            If Split(strEntry, " ")(0) = strIsotope Then strEnergies = Split(strEntry, " ")
+        Next
+        For intLine As Integer = 1 To 34
+            dblSF = 1
+            dblBF = 1
+            If intLine < strEnergies.Length Then
+                dblEnergyLine = Val(strEnergies(intLine))
+                dblMFP = InterpolateShieldMu(strMaterial, dblEnergyLine, blnEnergyAbsorption) * dblThickness
+                dblSF = Math.Exp(-dblMFP)
+                If blnBuildup Then dblBF = InterpolateBremBetaBuildup(dblEnergyLine, dblMFP, strMaterial)
+            End If
+            Select Case intLine
+                Case 1 : dblSF1 = dblSF : dblBF1 = dblBF
+                Case 2 : dblSF2 = dblSF : dblBF2 = dblBF
+                Case 3 : dblSF3 = dblSF : dblBF3 = dblBF
+                Case 4 : dblSF4 = dblSF : dblBF4 = dblBF
+                Case 5 : dblSF5 = dblSF : dblBF5 = dblBF
+                Case 6 : dblSF6 = dblSF : dblBF6 = dblBF
+                Case 7 : dblSF7 = dblSF : dblBF7 = dblBF
+                Case 8 : dblSF8 = dblSF : dblBF8 = dblBF
+                Case 9 : dblSF9 = dblSF : dblBF9 = dblBF
+                Case 10 : dblSF10 = dblSF : dblBF10 = dblBF
+                Case 11 : dblSF11 = dblSF : dblBF11 = dblBF
+                Case 12 : dblSF12 = dblSF : dblBF12 = dblBF
+                Case 13 : dblSF13 = dblSF : dblBF13 = dblBF
+                Case 14 : dblSF14 = dblSF : dblBF14 = dblBF
+                Case 15 : dblSF15 = dblSF : dblBF15 = dblBF
+                Case 16 : dblSF16 = dblSF : dblBF16 = dblBF
+                Case 17 : dblSF17 = dblSF : dblBF17 = dblBF
+                Case 18 : dblSF18 = dblSF : dblBF18 = dblBF
+                Case 19 : dblSF19 = dblSF : dblBF19 = dblBF
+                Case 20 : dblSF20 = dblSF : dblBF20 = dblBF
+                Case 21 : dblSF21 = dblSF : dblBF21 = dblBF
+                Case 22 : dblSF22 = dblSF : dblBF22 = dblBF
+                Case 23 : dblSF23 = dblSF : dblBF23 = dblBF
+                Case 24 : dblSF24 = dblSF : dblBF24 = dblBF
+                Case 25 : dblSF25 = dblSF : dblBF25 = dblBF
+                Case 26 : dblSF26 = dblSF : dblBF26 = dblBF
+                Case 27 : dblSF27 = dblSF : dblBF27 = dblBF
+                Case 28 : dblSF28 = dblSF : dblBF28 = dblBF
+                Case 29 : dblSF29 = dblSF : dblBF29 = dblBF
+                Case 30 : dblSF30 = dblSF : dblBF30 = dblBF
+                Case 31 : dblSF31 = dblSF : dblBF31 = dblBF
+                Case 32 : dblSF32 = dblSF : dblBF32 = dblBF
+                Case 33 : dblSF33 = dblSF : dblBF33 = dblBF
+                Case 34 : dblSF34 = dblSF : dblBF34 = dblBF
+            End Select
+        Next
+    End Sub
+#End Region
+
+#Region "Bremsstrahlung shields"
+    ''' <summary>
+    ''' Linear attenuation coefficient (cm⁻¹) of the beta shield material in cboBetaShieldMaterial at
+    ''' Energy (MeV).
+    ''' </summary>
+    Private Function InterpolateBremBetaMuen(ByVal Energy As Double) As Double
+        Return InterpolateShieldMu(cboBetaShieldMaterial.Text, Energy)
+    End Function
+
+    ''' <summary>
+    ''' The same for the X-ray shield material in cboXRayShieldMaterial.
+    ''' </summary>
+    Private Function InterpolateBremXRayMuen(ByVal Energy As Double) As Double
+        Return InterpolateShieldMu(cboXRayShieldMaterial.Text, Energy)
+    End Function
+
+    ''' <summary>
+    ''' Buildup factor of the X-ray shield material in cboXRayShieldMaterial, with the contract of
+    ''' InterpolateBremBetaBuildup.
+    ''' </summary>
+    Private Function InterpolateBremXRayBuildup(ByVal Energy As Double, ByVal MFP As Double) As Double
+        Return InterpolateBremBetaBuildup(Energy, MFP, cboXRayShieldMaterial.Text)
+    End Function
+#End Region
+
+#Region "Filled by later issues"
+
 
     Private Function InterpolateBetaRJFactor(ByVal Distance As Double) As Double
         Throw New NotImplementedException("InterpolateBetaRJFactor is filled by the Beta issue.")
     End Function
-
-    Private Function InterpolateBremBetaMuen(ByVal Energy As Double) As Double
-        Throw New NotImplementedException("InterpolateBremBetaMuen is filled by the Bremsstrahlung issue.")
-    End Function
-
-    Private Function InterpolateBremXRayMuen(ByVal Energy As Double) As Double
-        Throw New NotImplementedException("InterpolateBremXRayMuen is filled by the Bremsstrahlung issue.")
-    End Function
-
-    Private Function InterpolateBremXRayBuildup(ByVal Energy As Double, ByVal MFP As Double) As Double
-        Throw New NotImplementedException("InterpolateBremXRayBuildup is filled by the Bremsstrahlung issue.")
-    End Function
-
-
 #End Region
 End Class
