@@ -563,7 +563,7 @@ Partial Friend Class frmRad
 		End If
 	End Sub
 	
-	Private Sub optBetaCalcDirection0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optBetaCalcDirection0.CheckedChanged
+	Private Sub optBetaCalcDirection0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optBetaCalcDirection0.CheckedChanged, optBetaCalcDirection1.CheckedChanged
 		ChangeBetaLabels()
 		lblSrY.Visible = False
 		lblSrY2.Visible = False

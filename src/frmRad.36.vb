@@ -484,11 +484,89 @@ Partial Friend Class frmRad
     End Function
 #End Region
 
-#Region "Filled by later issues"
-
-
+#Region "Beta"
+    ''' <summary>
+    ''' The extrapolation-table factor RJ of the isotope in cboBetaIsotopes at Distance (cm), for the
+    ''' point source (dose rate in rad/hr = 3700·A[Ci]·RJ/d²) or, with optBetaGeometry1, the plane
+    ''' source (3700·A[Ci/cm²]·RJ, before backscatter); interpolated log-log between the tabulated
+    ''' distances, which span each isotope's distance window. The tables are derived from the
+    ''' program's own point-source formula of the fluence-rate method (5.768E-5·Φ·Ē·μ·exp(-μ·d·0.00129),
+    ''' μ = 16·(Emax - 0.0036)^-1.4, with its mean and maximum energies and branch weights):
+    ''' RJ = 5.768E+2/(4π)·Σ w·Ē·μ·exp(-μ·0.00129·d) for the point source, and for the plane source
+    ''' that kernel integrated over the plane, RJ = 5.768E+2/2·Σ w·Ē·μ·E1(μ·0.00129·d), with E1 the
+    ''' exponential integral. SrY-90 is per Sr-90 activity with its Y-90 in equilibrium.
+    ''' </summary>
     Private Function InterpolateBetaRJFactor(ByVal Distance As Double) As Double
-        Throw New NotImplementedException("InterpolateBetaRJFactor is filled by the Beta issue.")
+        Dim dblDistances() As Double, dblFactors() As Double
+        Select Case cboBetaIsotopes.Text & IIf(optBetaGeometry1.Checked, " Plane", " Point")
+            Case "H-3 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.52915, 0.56}
+                dblFactors = New Double() {1390.7, 1348.8, 1291.7, 1185.5, 1035.1, 888.35, 715.62, 527.09, 342.04, 145.03, 37.348, 30.117, 23.983}
+            Case "H-3 Plane"
+                dblDistances = New Double() {0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5}
+                dblFactors = New Double() {13905, 10330, 7122.3, 5022.9, 3272.5, 1918, 974.55, 291.98, 51.814}
+            Case "C-14 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 20.976, 22}
+                dblFactors = New Double() {502.49, 501.89, 501.05, 499.39, 496.77, 493.84, 489.72, 483.95, 475.9, 460.34, 436.76, 411.63, 378.54, 336.24, 284.35, 203.91, 120.53, 66.64, 28.827, 8.8125, 1.649, 1.2471, 0.93046}
+            Case "C-14 Plane"
+                dblDistances = New Double() {1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 13.416, 18}
+                dblFactors = New Double() {2979.6, 2199.6, 1522.2, 817.02, 351.37, 149.96, 49.334, 14.56, 3.0498}
+            Case "P-32 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 547.72, 600}
+                dblFactors = New Double() {241.41, 241.4, 241.39, 241.36, 241.32, 241.27, 241.2, 241.1, 240.96, 240.69, 240.26, 239.77, 239.09, 238.12, 236.77, 234.09, 229.93, 225.33, 218.98, 210.3, 198.6, 177.3, 148.17, 121.04, 90.935, 60.684, 34.25, 11.01, 1.83, 1.1483, 0.68925}
+            Case "P-32 Plane"
+                dblDistances = New Double() {6, 7.746, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 504.98, 510}
+                dblFactors = New Double() {3516, 3153.6, 2798.1, 2330.2, 1884.4, 1341.6, 871.22, 577.39, 346.26, 181.49, 79.19, 17.707, 2.0004, 1.8893, 1.7835}
+            Case "S-35 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 21.909, 24}
+                dblFactors = New Double() {450.43, 449.95, 449.26, 447.9, 445.75, 443.35, 439.97, 435.23, 428.63, 415.81, 396.33, 375.46, 347.81, 312.15, 267.87, 197.74, 122.37, 71.248, 33.157, 11.24, 2.4344, 1.4787, 0.85646}
+            Case "S-35 Plane"
+                dblDistances = New Double() {1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20}
+                dblFactors = New Double() {2867.3, 2147.1, 1514.1, 841.3, 380.93, 171.9, 61.071, 15.586, 2.5096}
+            Case "Co-60 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 57.446, 66}
+                dblFactors = New Double() {355.41, 355.26, 355.04, 354.61, 353.93, 353.17, 352.09, 350.57, 348.44, 344.24, 337.7, 330.49, 320.54, 306.99, 288.8, 255.83, 211.22, 170.2, 125.42, 81.449, 44.255, 13.232, 2.0154, 0.96601, 0.43463}
+            Case "Co-60 Plane"
+                dblDistances = New Double() {0.6, 0.7746, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 51.962, 54}
+                dblFactors = New Double() {5043.9, 4512.2, 3991.4, 3307.4, 2657.8, 1871.2, 1196.2, 779.9, 457.7, 233.14, 98.034, 20.721, 2.4424, 1.9997, 1.637}
+            Case "Sr-90 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 120, 144}
+                dblFactors = New Double() {338.45, 338.38, 338.28, 338.09, 337.79, 337.45, 336.97, 336.29, 335.34, 333.45, 330.48, 327.17, 322.55, 316.12, 307.24, 290.37, 265.56, 240.13, 208.27, 170.29, 128.1, 72.813, 29.806, 10.893, 2.6236, 0.99253, 0.30914}
+            Case "Sr-90 Plane"
+                dblDistances = New Double() {0.8, 0.89443, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 109.54, 120}
+                dblFactors = New Double() {5762.5, 5534.7, 5308, 4612.2, 3933, 3071.2, 2268.9, 1717.2, 1227.8, 814.61, 489.25, 201.45, 58.135, 16.039, 2.8792, 1.6726, 0.92887}
+            Case "Y-90 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 648.07, 840}
+                dblFactors = New Double() {216.77, 216.76, 216.75, 216.74, 216.71, 216.68, 216.64, 216.58, 216.5, 216.33, 216.07, 215.78, 215.37, 214.79, 213.97, 212.35, 209.82, 207, 203.07, 197.66, 190.24, 176.34, 156.41, 136.64, 112.87, 86.14, 58.778, 27.534, 8.3008, 3.1588, 0.90298}
+            Case "Y-90 Plane"
+                dblDistances = New Double() {8, 8.9443, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 600, 720}
+                dblFactors = New Double() {3305.4, 3161.6, 3018.7, 2582.1, 2159.3, 1630.4, 1149.9, 830.06, 557.72, 340.67, 183.06, 61.029, 12.761, 5.7073, 2.2327}
+            Case "SrY-90 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 651.92, 850}
+                dblFactors = New Double() {555.21, 555.14, 555.03, 554.83, 554.5, 554.13, 553.61, 552.87, 551.83, 549.78, 546.56, 542.95, 537.92, 530.91, 521.21, 502.72, 475.37, 447.13, 411.34, 367.95, 318.34, 249.15, 186.22, 147.53, 115.49, 86.49, 58.798, 27.534, 8.3008, 3.0806, 0.84594}
+            Case "SrY-90 Plane"
+                dblDistances = New Double() {5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 316.23, 500, 591.61, 700}
+                dblFactors = New Double() {6188.3, 5182.6, 4246.5, 3396.7, 2648.6, 1831.9, 1208, 846.09, 560.6, 340.95, 183.07, 61.029, 12.761, 6.1005, 2.6064}
+            Case "Cs-137 Point"
+                dblDistances = New Double() {0.01, 0.014142, 0.02, 0.031623, 0.05, 0.070711, 0.1, 0.14142, 0.2, 0.31623, 0.5, 0.70711, 1, 1.4142, 2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 141.42, 200, 228.04, 260}
+                dblFactors = New Double() {321.78, 321.71, 321.61, 321.42, 321.12, 320.78, 320.29, 319.61, 318.65, 316.76, 313.78, 310.46, 305.83, 299.4, 290.54, 273.75, 249.19, 224.21, 193.19, 156.68, 116.81, 65.949, 27.862, 11.567, 4.1764, 1.4973, 0.51067, 0.31816, 0.18687}
+            Case "Cs-137 Plane"
+                dblDistances = New Double() {2, 3.1623, 5, 7.0711, 10, 14.142, 20, 31.623, 50, 70.711, 100, 134.16, 180}
+                dblFactors = New Double() {3678, 2864.2, 2109.4, 1592.9, 1137.4, 755.56, 457.48, 196.14, 65.362, 24.362, 8.4653, 3.3288, 1.1739}
+            Case Else
+                Return 0
+        End Select
+        Return InterpolateLogLog(Distance, dblDistances, dblFactors)
     End Function
+
+    Private Sub cboBetaIsotopes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboBetaIsotopes.SelectedIndexChanged
+        txtBetaAnswer.Text = ""
+        lblBetaAnswer1.Visible = False
+        lblBetaAnswer1.Text = ""
+        lblSrY.Visible = False
+        lblSrY.Text = ""
+        lblSrY2.Visible = False
+        lblSrY2.Text = ""
+    End Sub
 #End Region
 End Class
