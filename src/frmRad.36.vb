@@ -156,6 +156,22 @@ Partial Friend Class frmRad
         cboBremDistanceUnits.SelectedIndex = 0
         cboBetaShieldThicknessUnits.SelectedIndex = 0
         cboXRayShieldThicknessUnits.SelectedIndex = 0
+
+        'X-RAY DEVICES
+        cboXrayDistanceUnits.Items.AddRange(New Object() {"Centimeters", "Meters", "Feet", "Inches"})
+        cboTubeDistance.Items.AddRange(New Object() {"Centimeters", "Meters", "Feet", "Inches"})
+        cboXrayDoseRateUnits.Items.AddRange(New Object() {"uR/hr", "mR/hr", "R/hr", "urem/hr", "mrem/hr", "rem/hr", "uSv/hr", "mSv/hr", "Sv/hr"})
+        cboTubeDose.Items.AddRange(New Object() {"uR/hr", "mR/hr", "R/hr", "urem/hr", "mrem/hr", "rem/hr", "uSv/hr", "mSv/hr", "Sv/hr"})
+        cboXRayShieldMaterial2.Items.AddRange(New Object() {"Lead", "Concrete", "Water", "Iron", "Tungsten", "Uranium", "Lead Glass", "Aluminum"})
+        cboXRayShieldThicknessUnits2.Items.AddRange(New Object() {"Millimeters", "Centimeters", "Inches", "Feet", "Meters"})
+        cboFilter.Items.AddRange(New Object() {"Aluminum", "Copper"})
+        cboXrayDistanceUnits.SelectedIndex = 0
+        cboTubeDistance.SelectedIndex = 0
+        cboXrayDoseRateUnits.SelectedIndex = 2
+        cboTubeDose.SelectedIndex = 2
+        cboXRayShieldMaterial2.SelectedIndex = 0
+        cboXRayShieldThicknessUnits2.SelectedIndex = 0
+        cboFilter.SelectedIndex = 0
     End Sub
 #End Region
 
@@ -482,6 +498,230 @@ Partial Friend Class frmRad
     Private Function InterpolateBremXRayBuildup(ByVal Energy As Double, ByVal MFP As Double) As Double
         Return InterpolateBremBetaBuildup(Energy, MFP, cboXRayShieldMaterial.Text)
     End Function
+#End Region
+
+#Region "X-Ray Devices"
+    ''' <summary>
+    ''' Tube voltages (kV) of the empirical output table in XrayTubeOutput.
+    ''' </summary>
+    Private Shared ReadOnly dblXrayTableKV() As Double = {15, 20, 30, 40, 50, 60, 80, 100, 120, 150, 200}
+
+    ''' <summary>
+    ''' Output of a constant-potential tungsten-target tube, R per mA·min at 1 m, at the voltage
+    ''' dblXrayVoltageKV behind the filter chosen in cboFilter and cboFilterThickness (total
+    ''' filtration). The table is computed, not measured: Kramers' thick-target spectrum with the
+    ''' conversion efficiency 1E-9·Z·V (Z = 74) spread over 4π, the filter's transmission from the
+    ''' NIST XCOM attenuation coefficients (as tabulated by xraylib 4.0) and the NIST mass
+    ''' energy-absorption coefficients of air, with 33.97 J/C and 2.58E-4 C/kg per R. At 100 kV
+    ''' behind 2 mm of aluminium it gives 1.6 R per mA·min, the order of measured outputs.
+    ''' </summary>
+    Private Function XrayTubeOutput() As Double
+        Dim dblOutput() As Double
+        Select Case cboFilter.Text & " " & cboFilterThickness.Text
+            Case "Aluminum 0.5"
+                dblOutput = New Double() {0.04058, 0.1704, 0.6097, 1.16, 1.758, 2.389, 3.701, 5.089, 6.536, 8.889, 13.15}
+            Case "Aluminum 1"
+                dblOutput = New Double() {0.004725, 0.04106, 0.2332, 0.5205, 0.8542, 1.219, 2.003, 2.861, 3.782, 5.326, 8.252}
+            Case "Aluminum 1.5"
+                dblOutput = New Double() {0.0008244, 0.0141, 0.1205, 0.3071, 0.5376, 0.7971, 1.373, 2.019, 2.73, 3.949, 6.335}
+            Case "Aluminum 2"
+                dblOutput = New Double() {0.0001718, 0.00566, 0.07088, 0.2038, 0.3775, 0.5789, 1.038, 1.566, 2.157, 3.191, 5.267}
+            Case "Aluminum 2.5"
+                dblOutput = New Double() {3.964E-5, 0.002485, 0.04493, 0.1445, 0.2819, 0.4457, 0.828, 1.278, 1.791, 2.701, 4.568}
+            Case "Aluminum 3"
+                dblOutput = New Double() {9.776E-6, 0.001157, 0.0299, 0.107, 0.2191, 0.3562, 0.6841, 1.078, 1.533, 2.353, 4.066}
+            Case "Aluminum 4"
+                dblOutput = New Double() {6.761E-7, 0.0002812, 0.01455, 0.0637, 0.1428, 0.2446, 0.4987, 0.8151, 1.191, 1.885, 3.378}
+            Case "Copper 0.1"
+                dblOutput = New Double() {0.01186, 0.0216, 0.06175, 0.1468, 0.2676, 0.415, 0.7683, 1.194, 1.688, 2.578, 4.443}
+            Case "Copper 0.2"
+                dblOutput = New Double() {0.0001847, 0.000355, 0.003769, 0.02402, 0.06708, 0.1311, 0.3121, 0.5608, 0.8764, 1.492, 2.897}
+            Case "Copper 0.3"
+                dblOutput = New Double() {3.883E-6, 7.834E-6, 0.0006184, 0.008223, 0.03046, 0.06914, 0.1936, 0.3812, 0.6335, 1.149, 2.383}
+            Case "Copper 0.5"
+                dblOutput = New Double() {2.337E-9, 5.204E-9, 3.53E-5, 0.001545, 0.009304, 0.0273, 0.1001, 0.2277, 0.4153, 0.825, 1.871}
+            Case "Copper 1"
+                dblOutput = New Double() {3.766E-17, 1.156E-16, 7.539E-8, 5.505E-5, 0.001014, 0.005231, 0.03347, 0.1005, 0.2165, 0.5016, 1.309}
+            Case Else
+                Return 0
+        End Select
+        Return InterpolateLogLog(dblXrayVoltageKV, dblXrayTableKV, dblOutput)
+    End Function
+
+    ''' <summary>
+    ''' R/hr per unit of a dose-rate unit, as ConvertDoseRate uses them.
+    ''' </summary>
+    Private Function XrayDoseRateFactor(ByVal strUnits As String) As Double
+        Select Case strUnits
+            Case "uR/hr"
+                Return 1000000.0
+            Case "mR/hr"
+                Return 1000
+            Case "R/hr"
+                Return 1
+            Case "urem/hr"
+                Return 877000
+            Case "mrem/hr"
+                Return 877
+            Case "rem/hr"
+                Return 0.877
+            Case "uSv/hr"
+                Return 8770
+            Case "mSv/hr"
+                Return 8.77
+            Case "Sv/hr"
+                Return 0.00877
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Centimeters per unit of a distance or thickness unit.
+    ''' </summary>
+    Private Function XrayLengthFactor(ByVal strUnits As String) As Double
+        Select Case strUnits
+            Case "Millimeters"
+                Return 0.1
+            Case "Centimeters"
+                Return 1
+            Case "Meters"
+                Return 100
+            Case "Inches"
+                Return 2.54
+            Case "Feet"
+                Return 30.48
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Dose rate of an X-ray tube at the entered distance: the tube's output per mA at a reference
+    ''' distance (the empirical table at 100 cm, or the entered output at its distance) times the
+    ''' current and the inverse square of the distance, times the shield's transmission and buildup
+    ''' at the maximum photon energy (kV/1000 MeV) when shielding is added.
+    ''' </summary>
+    Private Sub cmdXRayCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXRayCalculate.Click
+        txtXrayAnswer.Text = ""
+        intXrayErrorFlag = 0
+        If txtEnterCurrent.Text = "" Or txtXrayEnterDistance.Text = "" Or (optXrayCalc0.Checked And txtEnterVoltage.Text = "") Or (optXrayCalc1.Checked And (txtTubeDose.Text = "" Or txtTubeDistance.Text = "" Or txtTubeKV.Text = "")) Then
+            txtXrayAnswer.Text = "Incomplete Entry"
+        ElseIf Not IsNumeric(txtEnterCurrent.Text) Or Not IsNumeric(txtXrayEnterDistance.Text) Or (optXrayCalc0.Checked And Not IsNumeric(txtEnterVoltage.Text)) Or (optXrayCalc1.Checked And (Not IsNumeric(txtTubeDose.Text) Or Not IsNumeric(txtTubeDistance.Text) Or Not IsNumeric(txtTubeKV.Text))) Then
+            txtXrayAnswer.Text = "Invalid Entry"
+        ElseIf CDbl(txtXrayEnterDistance.Text) <= 0 Or (optXrayCalc1.Checked AndAlso CDbl(txtTubeDistance.Text) <= 0) Then
+            txtXrayAnswer.Text = "Distance <= 0"
+        ElseIf chkAddXRayShielding2.Checked AndAlso (Not IsNumeric(txtXrayShieldThickness2.Text) OrElse CDbl(txtXrayShieldThickness2.Text) <= 0) Then
+            txtXrayAnswer.Text = "Invalid Thickness"
+        End If
+        If txtXrayAnswer.Text <> "" Then
+            intXrayErrorFlag = 1
+            Exit Sub
+        End If
+
+        dblXrayCurrent = CDbl(txtEnterCurrent.Text)
+        dblXrayDistanceConversion = XrayLengthFactor(cboXrayDistanceUnits.Text)
+        dblXrayDistance = CDbl(txtXrayEnterDistance.Text) * dblXrayDistanceConversion
+        dblXrayDoseRateConversion = XrayDoseRateFactor(cboXrayDoseRateUnits.Text)
+        If optXrayCalc0.Checked Then
+            dblXrayVoltageKV = CDbl(txtEnterVoltage.Text)
+            If dblXrayVoltageKV < 15 Or dblXrayVoltageKV > 200 Then
+                txtXrayAnswer.Text = "Invalid Voltage"
+                intXrayErrorFlag = 1
+                Exit Sub
+            End If
+            ' R per mA·min at 100 cm, in R/hr.
+            dblTubeDoseRate = XrayTubeOutput() * 60
+            dblTubeDistance = 100
+        Else
+            dblXrayVoltageKV = CDbl(txtTubeKV.Text)
+            dblTubeDoseRateConversion = XrayDoseRateFactor(cboTubeDose.Text)
+            dblTubeDistanceConversion = XrayLengthFactor(cboTubeDistance.Text)
+            dblTubeDoseRate = CDbl(txtTubeDose.Text) / dblTubeDoseRateConversion
+            dblTubeDistance = CDbl(txtTubeDistance.Text) * dblTubeDistanceConversion
+        End If
+        dblXrayVoltageMEV = dblXrayVoltageKV / 1000
+
+        dblXraySF = 1
+        dblXrayBF = 1
+        If chkAddXRayShielding2.Checked Then
+            dblXrayThicknessConversion = XrayLengthFactor(cboXRayShieldThicknessUnits2.Text)
+            dblXrayShieldThickness = CDbl(txtXrayShieldThickness2.Text) * dblXrayThicknessConversion
+            dblXraySF = Math.Exp(-InterpolateShieldMu(cboXRayShieldMaterial2.Text, dblXrayVoltageMEV) * dblXrayShieldThickness)
+            If cboXRayShieldMaterial2.Text <> "Lead Glass" Then
+                dblXrayBF = InterpolateBremBetaBuildup(dblXrayVoltageMEV, InterpolateShieldMu(cboXRayShieldMaterial2.Text, dblXrayVoltageMEV) * dblXrayShieldThickness, cboXRayShieldMaterial2.Text)
+            End If
+        End If
+
+        dblXrayAnswer = dblTubeDoseRate * dblXrayCurrent * (dblTubeDistance / dblXrayDistance) ^ 2 * dblXraySF * dblXrayBF * dblXrayDoseRateConversion
+        txtXrayAnswer.Text = MyDisplay(dblXrayAnswer)
+    End Sub
+
+    Private Sub optXrayCalc0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optXrayCalc0.CheckedChanged
+        txtXrayAnswer.Text = ""
+        grpTubeOutput.Visible = optXrayCalc1.Checked
+        lblEnterVoltage.Visible = optXrayCalc0.Checked
+        txtEnterVoltage.Visible = optXrayCalc0.Checked
+        lblXrayVoltage.Visible = optXrayCalc0.Checked
+        lblFilterMedium.Visible = optXrayCalc0.Checked
+        cboFilter.Visible = optXrayCalc0.Checked
+        lblFilterThickness.Visible = optXrayCalc0.Checked
+        cboFilterThickness.Visible = optXrayCalc0.Checked
+    End Sub
+
+    Private Sub chkAddXRayShielding2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAddXRayShielding2.CheckedChanged
+        txtXrayAnswer.Text = ""
+        grpXrayShielding.Visible = chkAddXRayShielding2.Checked
+    End Sub
+
+    Private Sub cboXRayShieldMaterial2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboXRayShieldMaterial2.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+        intXrayShieldThicknessUnitsHolder = cboXRayShieldThicknessUnits2.SelectedIndex
+        strXrayShieldThicknessHolder = txtXrayShieldThickness2.Text
+    End Sub
+
+    Private Sub cboXRayShieldThicknessUnits2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboXRayShieldThicknessUnits2.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+        Select Case cboXRayShieldThicknessUnits2.Text
+            Case "Millimeters"
+                lblXrayShieldThicknessUnits2.Text = "mm"
+            Case "Centimeters"
+                lblXrayShieldThicknessUnits2.Text = "cm"
+            Case Else
+                lblXrayShieldThicknessUnits2.Text = cboXRayShieldThicknessUnits2.Text
+        End Select
+    End Sub
+
+    Private Sub cboXrayDistanceUnits_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboXrayDistanceUnits.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+        lblXrayDistance.Text = IIf(cboXrayDistanceUnits.Text = "Centimeters", "cm", cboXrayDistanceUnits.Text)
+    End Sub
+
+    Private Sub cboXrayDoseRateUnits_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboXrayDoseRateUnits.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+        lblXrayAnswer2.Text = cboXrayDoseRateUnits.Text
+    End Sub
+
+    Private Sub cboFilter_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboFilter.KeyPress, cboFilterThickness.KeyPress
+        e.Handled = True
+    End Sub
+
+    ''' <summary>
+    ''' The thicknesses of the output table for the chosen medium.
+    ''' </summary>
+    Private Sub cboFilter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFilter.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+        cboFilterThickness.Items.Clear()
+        If cboFilter.Text = "Copper" Then
+            cboFilterThickness.Items.AddRange(New Object() {"0.1", "0.2", "0.3", "0.5", "1"})
+            cboFilterThickness.SelectedIndex = 0
+        Else
+            cboFilterThickness.Items.AddRange(New Object() {"0.5", "1", "1.5", "2", "2.5", "3", "4"})
+            cboFilterThickness.SelectedIndex = 3
+        End If
+    End Sub
+
+    Private Sub cboFilterThickness_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFilterThickness.SelectedIndexChanged
+        txtXrayAnswer.Text = ""
+    End Sub
 #End Region
 
 #Region "Beta"
