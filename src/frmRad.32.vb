@@ -38,6 +38,8 @@ Partial Friend Class frmRad
                     objAppDecay = New Excel.Application
                     objWbookDecay = objAppDecay.Workbooks.Add
                     objWSheetDecay = objWbookDecay.ActiveSheet
+                    ' Data rows start below the two header rows.
+                    intDecayRowCount = 3
                     ' With cmdDateTime visible the rows hold dates only (10 columns). With cmdDate
                     ' visible they hold separate date and time columns (12 columns).
                     If cmdDateTime.Visible = True Then
@@ -182,6 +184,8 @@ Partial Friend Class frmRad
                     objAppDecay = New Excel.Application
                     objWbookDecay = objAppDecay.Workbooks.Add
                     objWSheetDecay = objWbookDecay.ActiveSheet
+                    ' Data rows start below the two header rows.
+                    intDecayRowCount = 3
                     If cmdDateTime.Visible = True Then
                         objWSheetDecay.Columns("B").ColumnWidth = 11.5
                         objWSheetDecay.Columns("C").ColumnWidth = 11.5
@@ -210,8 +214,8 @@ Partial Friend Class frmRad
                         objWSheetDecay.Columns("E").ColumnWidth = 11.5
                         objWSheetDecay.Cells(1, 1).Value = "Item"
                         objWSheetDecay.Cells(1, 2).Value = "Original"
-                        objWSheetDecay.Cells(1, 3).Value = "New"
-                        objWSheetDecay.Cells(1, 4).Value = "Original"
+                        objWSheetDecay.Cells(1, 3).Value = "Original"
+                        objWSheetDecay.Cells(1, 4).Value = "New"
                         objWSheetDecay.Cells(1, 5).Value = "New"
                         objWSheetDecay.Cells(1, 6).Value = "Original"
                         objWSheetDecay.Cells(1, 7).Value = "Activity"

@@ -47,4 +47,21 @@ Friend Module FormHelper
         button.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Clicks a Show Workbook button and returns the rows of the sheet that the Excel stand-in
+    ''' writes, each split into its cells.
+    ''' </summary>
+    Public Function ShowWorkbook(ByVal button As Button) As String()()
+        Dim output As New IO.StringWriter()
+        Dim console As IO.TextWriter = System.Console.Out
+        System.Console.SetOut(output)
+        Try
+            Click(button)
+        Finally
+            System.Console.SetOut(console)
+        End Try
+        Dim path = output.ToString().Split(New String() {"Workbook written to "}, StringSplitOptions.None)(1).Trim()
+        Return IO.File.ReadAllLines(path).Select(Function(line) line.Split(ControlChars.Tab)).ToArray()
+    End Function
+
 End Module
