@@ -45,6 +45,6 @@ Friend Class frmAbout
     End Sub
 
     Private Sub cmdAboutOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAboutOK.Click
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 End Class

@@ -43,12 +43,14 @@ Friend Class frmCalculations
 #End Region
 
     Private Sub cmdCalculationsOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalculationsOK.Click
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
     
     Private Sub frmCalculations_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Cancelling the close keeps the form alive so the default instance can be shown again;
-        ' the window is only hidden.
+        ' the window is only hidden. A modal dialog is only hidden by its close anyway, and
+        ' leaving the program is not stopped.
+        If Me.Modal OrElse (TypeOf e Is FormClosingEventArgs AndAlso CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall) Then Exit Sub
         e.Cancel = True
         Me.Hide()
     End Sub

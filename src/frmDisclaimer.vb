@@ -2,7 +2,7 @@ Public Class frmDisclaimer
 
     Private Sub SScmdAboutOK_Click(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles SScmdAboutOK.Click
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub frmDisclaimer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -53,12 +53,14 @@ Public Class frmFormat2
 
     Private Sub cmdFormatOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFormatOK.Click
         ' OK only hides, leaving the selections in place for the caller to read.
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub frmFormat2_FormClosing(ByVal eventSender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Cancelling the close and hiding instead keeps this instance alive, so the chosen options
-        ' survive until the next showing. Without it the form would be disposed.
+        ' survive until the next showing. Without it the form would be disposed. A modal dialog is
+        ' only hidden by its close anyway, and leaving the program is not stopped.
+        If Me.Modal Or e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
         Me.Hide()
     End Sub

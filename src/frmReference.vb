@@ -33,7 +33,9 @@ Friend Class frmReference
         Me.txtReferences.ReadOnly = True
         Me.txtReferences.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtReferences.Size = New System.Drawing.Size(460, 220)
-        Me.txtReferences.Text = "Beta dose rates: Handbook of Health Physics and Radiological Health, 3rd Edition." & vbCrLf
+        Me.txtReferences.Text = "Beta dose rates: Handbook of Health Physics and Radiological Health, 3rd Edition." & vbCrLf & _
+            "Half-lives: NUBASE2020 evaluation of nuclear physics properties (F.G. Kondev et al., Chinese Physics C 45, 030001, 2021)." & vbCrLf & _
+            "Air energy-absorption and shield attenuation coefficients: J.H. Hubbell and S.M. Seltzer, NIST Standard Reference Database 126; M.J. Berger et al., XCOM, NIST Standard Reference Database 8." & vbCrLf
         Me.cmdReferenceOK.Location = New System.Drawing.Point(213, 270)
         Me.cmdReferenceOK.Name = "cmdReferenceOK"
         Me.cmdReferenceOK.Size = New System.Drawing.Size(73, 25)
@@ -49,6 +51,6 @@ Friend Class frmReference
     End Sub
 
     Private Sub cmdReferenceOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReferenceOK.Click
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 End Class
