@@ -3,11 +3,6 @@
 ''' </summary>
 Public Class DecayTests
 
-    Private Shared Sub AssertClose(ByVal expected As Double, ByVal actual As String, Optional ByVal tolerance As Double = 0.001)
-        Assert.True(IsNumeric(actual), "not a number: " & actual)
-        Assert.InRange(CDbl(actual), expected * (1 - tolerance), expected * (1 + tolerance))
-    End Sub
-
     Private Shared Sub SetDates(ByVal form As frmRad, ByVal original As Date, ByVal calculation As Date)
         form.txtOrigDate.Value = original
         form.txtCalcDate.Value = calculation

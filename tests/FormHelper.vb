@@ -42,6 +42,14 @@ Friend Module FormHelper
         End While
     End Sub
 
+    ''' <summary>
+    ''' Asserts that a result box holds a number within a relative tolerance of the expected value.
+    ''' </summary>
+    Public Sub AssertClose(ByVal expected As Double, ByVal actual As String, Optional ByVal tolerance As Double = 0.001)
+        Assert.True(IsNumeric(actual), "not a number: " & actual)
+        Assert.InRange(CDbl(actual), expected * (1 - tolerance), expected * (1 + tolerance))
+    End Sub
+
     Public Sub Click(ByVal button As Button)
         ShowPageOf(button)
         button.PerformClick()

@@ -4,11 +4,6 @@
 ''' </summary>
 Public Class StartUpTests
 
-    Private Shared Sub AssertClose(ByVal expected As Double, ByVal actual As String, Optional ByVal tolerance As Double = 0.001)
-        Assert.True(IsNumeric(actual), "not a number: " & actual)
-        Assert.InRange(CDbl(actual), expected * (1 - tolerance), expected * (1 + tolerance))
-    End Sub
-
     <Fact>
     Public Sub ConversionsOfActivityDoseAbsorbedDoseAndConcentration()
         Using form = OpenMainForm()
