@@ -177,6 +177,8 @@ ErrorHandler:
         'End of phase 2
         'Ok
         If Err.Number = 13 Then
+			dGramUAnswer1 = 0
+			dGramPuAnswer1 = 0
 			txtGramAnswer1.Text = "Invalid Entry"
 			txtUTotal.Text = "Invalid Entry"
 			txtPuTotal.Text = "Invalid Entry"

@@ -181,6 +181,8 @@ ErrorHandler:
 		' CDbl on text that is not a number raises error 13. The row, both totals and the input
 		' focus are all set so the user can correct the entry.
 		If Err.Number = 13 Then 'Type mismatch error
+			dGramUAnswer2 = 0
+			dGramPuAnswer2 = 0
 			txtGramAnswer2.Text = "Invalid Entry"
 			txtUTotal.Text = "Invalid Entry"
 			txtPuTotal.Text = "Invalid Entry"
@@ -346,6 +348,8 @@ ErrorHandler:
 ErrorHandler: 
 		
 		If Err.Number = 13 Then 'Type mismatch error
+			dGramUAnswer3 = 0
+			dGramPuAnswer3 = 0
 			txtGramAnswer3.Text = "Invalid Entry"
 			txtUTotal.Text = "Invalid Entry"
 			txtPuTotal.Text = "Invalid Entry"

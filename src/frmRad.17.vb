@@ -145,6 +145,8 @@ Partial Friend Class frmRad
         Exit Sub
 err_Keypress:
         If Err.Number = 13 Then
+            dGramUAnswer4 = 0
+            dGramPuAnswer4 = 0
             txtGramAnswer4.Text = "Invalid Entry"
             txtUTotal.Text = "Invalid Entry"
             txtPuTotal.Text = "Invalid Entry"
@@ -299,6 +301,8 @@ err_Keypress:
         Exit Sub
 err_Keypress:
         If Err.Number = 13 Then
+            dGramUAnswer5 = 0
+            dGramPuAnswer5 = 0
             txtGramAnswer5.Text = "Invalid Entry"
             txtUTotal.Text = "Invalid Entry"
             txtPuTotal.Text = "Invalid Entry"

@@ -43,6 +43,11 @@ Public Class StartUpTests
             AssertClose(2976190.476, form.txtGramAnswer1.Text)
             AssertClose(462748.727, form.txtGramAnswer2.Text)
             AssertClose(3438939.2, form.txtUTotal.Text)
+            ' A row left invalid adds nothing when another row is edited.
+            TypeInto(form.txtEnterGram2, "1e")
+            Assert.Equal("Invalid Entry", form.txtGramAnswer2.Text)
+            TypeInto(form.txtEnterGram1, "1")
+            AssertClose(2976190.476, form.txtUTotal.Text)
         End Using
     End Sub
 
