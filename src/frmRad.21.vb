@@ -28,14 +28,14 @@ Inherits System.Windows.Forms.Form
             End If
         ElseIf fFormat.optFormat1.Checked Then
             'Scientific
-            If dResult < 1.0E-309 Or dResult > 1.0E+308 Then
+            If (dResult <> 0 And System.Math.Abs(dResult) < 1.0E-309) Or System.Math.Abs(dResult) > 1.0E+308 Then
                 MyDisplay = cUnranged
             Else
                 MyDisplay = dResult.ToString("E")
             End If
         ElseIf fFormat.optFormat3.Checked Then
             'Scientific
-            If dResult < 1.0E-309 Or dResult > 1.0E+308 Then
+            If (dResult <> 0 And System.Math.Abs(dResult) < 1.0E-309) Or System.Math.Abs(dResult) > 1.0E+308 Then
                 MyDisplay = cUnranged
             Else
                 ' Two decimals with a lowercase e, so 12345 shows as 1.23e+004.
@@ -43,7 +43,7 @@ Inherits System.Windows.Forms.Form
             End If
         ElseIf fFormat.optFormat2.Checked And fFormat.optPlaces0.Checked Then
             'General
-            If dResult < 1.0E-309 Or dResult > 1.0E+308 Then
+            If (dResult <> 0 And System.Math.Abs(dResult) < 1.0E-309) Or System.Math.Abs(dResult) > 1.0E+308 Then
                 MyDisplay = cUnranged
             Else
                 If dResult < 0.00000000000001 Or dResult > 100000000000000 Then
@@ -60,7 +60,7 @@ Inherits System.Windows.Forms.Form
             End If
         ElseIf fFormat.optFormat2.Checked And fFormat.optPlaces1.Checked Then
             'Genreal and precices
-            If dResult < 1.0E-309 Or dResult > 1.0E+308 Then
+            If (dResult <> 0 And System.Math.Abs(dResult) < 1.0E-309) Or System.Math.Abs(dResult) > 1.0E+308 Then
                 MyDisplay = cUnranged
             Else
                 If dResult < 0.00000000000001 Or dResult > 100000000000000 Then
