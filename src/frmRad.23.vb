@@ -44,6 +44,9 @@ Partial Friend Class frmRad
 					' into this one. Only the plane-source side-window formulas read it. An
 					' isotope or surface text not listed below leaves it at 1.
 					dblBetaBackScatterCF = 1		'needed for all A-G geometries
+					lblBetaAnswer1.Visible = False
+					lblSrY.Visible = False
+					lblSrY2.Visible = False
 					
 					' Backscatter is looked up only for a plane source in side-window geometry,
 					' the one case whose formulas use it.
@@ -243,7 +246,7 @@ Partial Friend Class frmRad
 									' Distance limits are tested after conversion, so they are in
 									' centimetres whatever unit was entered. Exit Sub skips the
 									' label updates at the end, so lblBetaAnswer1 and the SrY-90
-									' labels keep their text from the previous calculation.
+									' labels stay hidden.
 									If dblBetaDistance < 0.01 Then
 										txtBetaAnswer.Text = "Too Close"
 										Exit Sub
