@@ -398,7 +398,7 @@ Partial Friend Class frmRad
                 Beta1(8, 19) = 3.24
                 Beta1(8, 20) = 3.27
                 Beta1(8, 21) = 4.17
-                Beta1(8, 22) = 4041.0
+                Beta1(8, 22) = 4.041
                 Beta1(8, 23) = 4.35
                 Beta1(8, 24) = 4.56
                 Beta1(8, 25) = 4.84
@@ -744,11 +744,11 @@ Partial Friend Class frmRad
 
                 ' Same search over the energy breakpoints. Mu1 and Mu2 hold the energy bracket, j
                 ' its lower index. The guard above ensures Energy is at least xRefArray(0).
-                ' Finding a bracket also needs Energy below the last breakpoint, 15.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' Energy at or above the last breakpoint, 15, uses the last interval.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next
@@ -1371,12 +1371,12 @@ Partial Friend Class frmRad
                     End If
                 Next
 
-                ' The guard above ensures Energy is at least 0.015. A bracket also needs Energy
-                ' below 15.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' The guard above ensures Energy is at least 0.015. Energy at or above 15 uses
+                ' the last interval.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next
@@ -1974,11 +1974,11 @@ Partial Friend Class frmRad
                     End If
                 Next
 
-                ' A bracket needs Energy from 0.015 up to, but not including, 15.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' Energy below 15 finds its bracket; at or above 15 the last interval is used.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next
@@ -2579,11 +2579,11 @@ Partial Friend Class frmRad
                     End If
                 Next
 
-                ' A bracket needs Energy from 0.015 up to, but not including, 15.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' Energy below 15 finds its bracket; at or above 15 the last interval is used.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next
@@ -3181,11 +3181,11 @@ Partial Friend Class frmRad
                     End If
                 Next
 
-                ' A bracket needs Energy from 0.015 up to, but not including, 15.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' Energy below 15 finds its bracket; at or above 15 the last interval is used.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next
@@ -3955,12 +3955,12 @@ Partial Friend Class frmRad
                     End If
                 Next
 
-                ' A bracket needs Energy from 0.015 up to, but not including, 15. With 33
-                ' breakpoints, j runs up to 31 when a bracket is found.
-                For j = 0 To xRefArray.GetUpperBound(0)
+                ' Energy at or above 15 uses the last interval, from 10 to 15. With 33
+                ' breakpoints, j runs up to 31.
+                For j = 0 To xRefArray.GetUpperBound(0) - 1
                     Mu1 = xRefArray(j)
                     Mu2 = xRefArray(j + 1)
-                    If Energy >= Mu1 And Energy < Mu2 Then
+                    If Energy >= Mu1 And (Energy < Mu2 Or j = xRefArray.GetUpperBound(0) - 1) Then
                         Exit For
                     End If
                 Next

@@ -3,8 +3,8 @@
 ''' </summary>
 Public Class ShieldingTests
 
-    Private Shared Function ShieldedRate(ByVal form As frmRad, ByVal material As String, ByVal thickness As String) As Double
-        form.cboIsotopeSelect.SelectedItem = "Cs-137"
+    Private Shared Function ShieldedRate(ByVal form As frmRad, ByVal material As String, ByVal thickness As String, Optional ByVal isotope As String = "Cs-137") As Double
+        form.cboIsotopeSelect.SelectedItem = isotope
         TypeInto(form.txtEnterActivity, "1")
         TypeInto(form.txtEnterDistance, "100")
         form.chkAddShielding.Checked = True
@@ -28,6 +28,10 @@ Public Class ShieldingTests
             form.chkUseBuildup.Checked = False
             form.optMassEnergy.Checked = True
             Assert.True(ShieldedRate(form, "Lead", "5") > 10 * attenuated)
+            ' Na-24's 2.75 MeV line at about 8 mean free paths: more lead still passes less.
+            form.optAttenuation.Checked = True
+            form.chkUseBuildup.Checked = True
+            Assert.True(ShieldedRate(form, "Lead", "17", "Na-24") < ShieldedRate(form, "Lead", "14", "Na-24"))
         End Using
     End Sub
 
