@@ -309,7 +309,9 @@ Partial Friend Class frmRad
             ' This caption matches neither branch above, so further clicks write nothing until the
             ' program is restarted.
             cmdStartExcelDecay.Text = "Open Excel"
-            If Not (objAppDecay.Workbooks Is Nothing) Then
+            cmdShowWorkbookDecay.Enabled = False
+            Try
+            If objAppDecay IsNot Nothing AndAlso Not (objAppDecay.Workbooks Is Nothing) Then
                 objAppDecay.Visible = True
                 ' The workbook and worksheet fields are reused as loop variables and set to
                 ' Nothing after each release, so all three Excel fields end up Nothing or released
@@ -331,7 +333,10 @@ Partial Friend Class frmRad
             End If
             ' Quit ends the Excel instance started on the first click. The application object
             ' itself is not passed to ReleaseComObject here.
-            objAppDecay.Quit()
+            If objAppDecay IsNot Nothing Then objAppDecay.Quit()
+            Catch eCleanup As COMException
+                ' Excel is no longer reachable, so there is nothing left to close.
+            End Try
             Exit Sub
         End Try
     End Sub

@@ -45,20 +45,25 @@ Partial Friend Class frmRad
         Catch eError As Exception
             MessageBox.Show("Excel was closed and is no longer available.  This is normal behavior for Excel objects, not a bug.  To use Excel again on the " & strTab & " calculator, exit Rad Pro Calculator then restart the program.  Extended Error Message: " & eError.Message, "Excel Object Was Killed!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmdStart.Text = "Open Excel"
-            If Not (objApp.Workbooks Is Nothing) Then
-                objApp.Visible = True
-                For Each objWbook In objApp.Workbooks
-                    For Each objWsheet In objWbook.Worksheets
-                        Marshal.ReleaseComObject(objWsheet)
-                        objWsheet = Nothing
+            cmdShow.Enabled = False
+            Try
+                If objApp IsNot Nothing AndAlso Not (objApp.Workbooks Is Nothing) Then
+                    objApp.Visible = True
+                    For Each objWbook In objApp.Workbooks
+                        For Each objWsheet In objWbook.Worksheets
+                            Marshal.ReleaseComObject(objWsheet)
+                            objWsheet = Nothing
+                        Next
+                        objWbook.Close(False)
+                        Marshal.ReleaseComObject(objWbook)
+                        objWbook = Nothing
                     Next
-                    objWbook.Close(False)
-                    Marshal.ReleaseComObject(objWbook)
-                    objWbook = Nothing
-                Next
-                objApp.Workbooks.Close()
-            End If
-            objApp.Quit()
+                    objApp.Workbooks.Close()
+                End If
+                If objApp IsNot Nothing Then objApp.Quit()
+            Catch eCleanup As COMException
+                ' Excel is no longer reachable, so there is nothing left to close.
+            End Try
         End Try
     End Sub
 
