@@ -65,6 +65,11 @@ Partial Friend Class frmRad
         ' In shield-thickness mode the distance box holds the target dose-rate and the activity
         ' box holds the initial dose-rate.
         dblDose = CType(txtEnterDistance.Text, Double)
+        If dblDose < 0 Then
+            txtAnswer.Text = "Invalid Entry"
+            lblAnswer1.Visible = False
+            Exit Sub
+        End If
         optGammaConvert1.Checked = True
 
         ' The activity is back-calculated at 300 cm and the dose rate is recomputed at the same
@@ -343,8 +348,8 @@ ErrHandler:
             lblDistanceUnits.Visible = True
             cboDistanceUnits.Visible = True
 
-            lblEnterActivity.Text = "Enter Activity"
-            lblActivity.Text = cboDoseRateUnits.Text
+            lblEnterActivity.Text = If(optGammaConvert1.Checked, "Enter Dose-Rate", "Enter Activity")
+            lblActivity.Text = If(optGammaConvert1.Checked, cboDoseRateUnits.Text, cboActivityUnits3.Text)
             lblEnterDistance.Text = " Enter Distance"
 
             If optGammaConvert0.Checked = True Then
@@ -397,12 +402,7 @@ ErrHandler:
             lblActivity.Text = cboDoseRateUnits.Text
             ' Here the distance box takes the target dose-rate.
             lblEnterDistance.Text = " Enter Target Dose-Rate"
-            If cboDistanceUnits.Text = "Centimeters" Then
-                lblDistance.Text = "cm"
-            Else
-                lblDistance.Text = cboDoseRateUnits.Text
-
-            End If
+            lblDistance.Text = cboDoseRateUnits.Text
             lblShieldThickness.Visible = False
             txtShieldThickness.Visible = False
             lblShieldThicknessUnits.Visible = False

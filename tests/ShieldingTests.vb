@@ -63,6 +63,10 @@ Public Class ShieldingTests
             Click(form.cmdCalculateAct_Exp)
             ' ln(100) / 1.25 per cm, in steps of 0.1 cm.
             Assert.InRange(CDbl(form.txtAnswer.Text), 3.4, 4.1)
+            ' A negative target can never be reached.
+            TypeInto(form.txtEnterDistance, "-1")
+            Click(form.cmdCalculateAct_Exp)
+            Assert.Equal("Invalid Entry", form.txtAnswer.Text)
         End Using
     End Sub
 
