@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 ''' <summary>
-''' Physical data that the calculations share; frmRad.4.vb imports it as RadProCalculator.Functions.
+''' Physical data that the calculations share; frmRad.MdcControls.vb imports it as RadProCalculator.Functions.
 ''' </summary>
 Public Module Functions
 
