@@ -311,29 +311,29 @@ Partial Friend Class frmRad
             cmdStartExcelDecay.Text = "Open Excel"
             cmdShowWorkbookDecay.Enabled = False
             Try
-            If objAppDecay IsNot Nothing AndAlso Not (objAppDecay.Workbooks Is Nothing) Then
-                objAppDecay.Visible = True
-                ' The workbook and worksheet fields are reused as loop variables and set to
-                ' Nothing after each release, so all three Excel fields end up Nothing or released
-                ' when this block finishes.
-                For Each objWbookDecay In objAppDecay.Workbooks
-                    For Each objWSheetDecay In objWbookDecay.Worksheets
-                        ' Each worksheet COM reference is released before its workbook is closed,
-                        ' so no sheet reference keeps the workbook alive.
-                        Marshal.ReleaseComObject(objWSheetDecay)
-                        objWSheetDecay = Nothing
+                If objAppDecay IsNot Nothing AndAlso Not (objAppDecay.Workbooks Is Nothing) Then
+                    objAppDecay.Visible = True
+                    ' The workbook and worksheet fields are reused as loop variables and set to
+                    ' Nothing after each release, so all three Excel fields end up Nothing or released
+                    ' when this block finishes.
+                    For Each objWbookDecay In objAppDecay.Workbooks
+                        For Each objWSheetDecay In objWbookDecay.Worksheets
+                            ' Each worksheet COM reference is released before its workbook is closed,
+                            ' so no sheet reference keeps the workbook alive.
+                            Marshal.ReleaseComObject(objWSheetDecay)
+                            objWSheetDecay = Nothing
+                        Next
+                        ' Passing False closes the workbook without saving and without prompting the
+                        ' user.
+                        objWbookDecay.Close(False)
+                        Marshal.ReleaseComObject(objWbookDecay)
+                        objWbookDecay = Nothing
                     Next
-                    ' Passing False closes the workbook without saving and without prompting the
-                    ' user.
-                    objWbookDecay.Close(False)
-                    Marshal.ReleaseComObject(objWbookDecay)
-                    objWbookDecay = Nothing
-                Next
-                objAppDecay.Workbooks.Close()
-            End If
-            ' Quit ends the Excel instance started on the first click. The application object
-            ' itself is not passed to ReleaseComObject here.
-            If objAppDecay IsNot Nothing Then objAppDecay.Quit()
+                    objAppDecay.Workbooks.Close()
+                End If
+                ' Quit ends the Excel instance started on the first click. The application object
+                ' itself is not passed to ReleaseComObject here.
+                If objAppDecay IsNot Nothing Then objAppDecay.Quit()
             Catch eCleanup As COMException
                 ' Excel is no longer reachable, so there is nothing left to close.
             End Try
