@@ -348,8 +348,6 @@ ErrHandler:
             lblDistanceUnits.Visible = True
             cboDistanceUnits.Visible = True
 
-            lblEnterActivity.Text = If(optGammaConvert1.Checked, "Enter Dose-Rate", "Enter Activity")
-            lblActivity.Text = If(optGammaConvert1.Checked, cboDoseRateUnits.Text, cboActivityUnits3.Text)
             lblEnterDistance.Text = " Enter Distance"
 
             If optGammaConvert0.Checked = True Then
