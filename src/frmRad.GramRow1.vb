@@ -185,6 +185,8 @@ ErrorHandler:
 			txtEnterGram1.Focus()
 			Exit Sub
 		ElseIf Err.Number = 6 Then 
+			dGramUAnswer1 = 0
+			dGramPuAnswer1 = 0
 			txtGramAnswer1.Text = "Overflow"
 			txtUTotal.Text = "Overflow"
 			txtPuTotal.Text = "Overflow"

@@ -188,6 +188,8 @@ ErrorHandler:
 			txtPuTotal.Text = "Invalid Entry"
 			txtEnterGram2.Focus()
 		ElseIf Err.Number = 6 Then 'Overflow Error
+			dGramUAnswer2 = 0
+			dGramPuAnswer2 = 0
 			txtGramAnswer2.Text = "Overflow"
 			txtUTotal.Text = "Overflow"
 			txtPuTotal.Text = "Overflow"
@@ -355,6 +357,8 @@ ErrorHandler:
 			txtPuTotal.Text = "Invalid Entry"
 			txtEnterGram3.Focus()
 		ElseIf Err.Number = 6 Then 'Overflow Error
+			dGramUAnswer3 = 0
+			dGramPuAnswer3 = 0
 			txtGramAnswer3.Text = "Overflow"
 			txtUTotal.Text = "Overflow"
 			txtPuTotal.Text = "Overflow"

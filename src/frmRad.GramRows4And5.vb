@@ -154,6 +154,8 @@ err_Keypress:
             Exit Sub
         End If
         If Err.Number = 6 Then
+            dGramUAnswer4 = 0
+            dGramPuAnswer4 = 0
             txtGramAnswer4.Text = "Overflow"
             txtUTotal.Text = "Overflow"
             txtPuTotal.Text = "Overflow"
@@ -310,6 +312,8 @@ err_Keypress:
             Exit Sub
         End If
         If Err.Number = 6 Then
+            dGramUAnswer5 = 0
+            dGramPuAnswer5 = 0
             txtGramAnswer5.Text = "Overflow"
             txtUTotal.Text = "Overflow"
             txtPuTotal.Text = "Overflow"

@@ -48,6 +48,11 @@ Public Class StartUpTests
             Assert.Equal("Invalid Entry", form.txtGramAnswer2.Text)
             TypeInto(form.txtEnterGram1, "1")
             AssertClose(2976190.476, form.txtUTotal.Text)
+            ' Nor a row left at overflow.
+            TypeInto(form.txtEnterGram2, "1e400")
+            Assert.Equal("Overflow", form.txtGramAnswer2.Text)
+            TypeInto(form.txtEnterGram1, "1")
+            AssertClose(2976190.476, form.txtUTotal.Text)
         End Using
     End Sub
 
