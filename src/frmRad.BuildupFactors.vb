@@ -595,7 +595,7 @@ Partial Friend Class frmRad
                 Beta1(15, 13) = 1.5
                 Beta1(15, 14) = 1.75
                 Beta1(15, 15) = 2.45
-                Beta1(15, 16) = 3031.0
+                Beta1(15, 16) = 3.31
                 Beta1(15, 17) = 4.02
                 Beta1(15, 18) = 5.84
                 Beta1(15, 19) = 7.79
@@ -624,7 +624,7 @@ Partial Friend Class frmRad
                 Beta1(16, 13) = 2.42
                 Beta1(16, 14) = 4.51
                 Beta1(16, 15) = 8.89
-                Beta1(16, 16) = 281590.44
+                Beta1(16, 16) = 15.27
                 Beta1(16, 17) = 22.42
                 Beta1(16, 18) = 38.04
                 Beta1(16, 19) = 60.69
@@ -653,7 +653,7 @@ Partial Friend Class frmRad
                 Beta1(17, 13) = 3.42
                 Beta1(17, 14) = 7.51
                 Beta1(17, 15) = 15.89
-                Beta1(17, 16) = 584372.44
+                Beta1(17, 16) = 28.27
                 Beta1(17, 17) = 42.42
                 Beta1(17, 18) = 73.04
                 Beta1(17, 19) = 118.19
@@ -682,7 +682,7 @@ Partial Friend Class frmRad
                 Beta1(18, 13) = 11.42
                 Beta1(18, 14) = 31.51
                 Beta1(18, 15) = 71.89
-                Beta1(18, 16) = 3006628.44
+                Beta1(18, 16) = 132.27
                 Beta1(18, 17) = 202.42
                 Beta1(18, 18) = 353.04
                 Beta1(18, 19) = 578.19
@@ -715,7 +715,7 @@ Partial Friend Class frmRad
                 Beta1(19, 13) = 2.0E+47
                 Beta1(19, 14) = 6.0E+47
                 Beta1(19, 15) = 1.4E+48
-                Beta1(19, 16) = 6.05564E+52
+                Beta1(19, 16) = 2.6E+48
                 Beta1(19, 17) = 4.0E+48
                 Beta1(19, 18) = 7.0E+48
                 Beta1(19, 19) = 1.15E+49

@@ -32,6 +32,8 @@ Public Class ShieldingTests
             form.optAttenuation.Checked = True
             form.chkUseBuildup.Checked = True
             Assert.True(ShieldedRate(form, "Lead", "17", "Na-24") < ShieldedRate(form, "Lead", "14", "Na-24"))
+            ' F-18's 0.511 MeV line at 32 and 36 mean free paths.
+            Assert.True(ShieldedRate(form, "Lead", "20", "F-18") < ShieldedRate(form, "Lead", "18", "F-18"))
         End Using
     End Sub
 
