@@ -443,7 +443,7 @@ Partial Friend Class frmRad
                 Beta1(10, 6) = 79148.5
                 Beta1(10, 7) = 1240.0
                 Beta1(10, 8) = 235.0
-                Beta1(10, 9) = 4.01
+                Beta1(10, 9) = 40.1
                 Beta1(10, 10) = 7.47
                 Beta1(10, 11) = 2.47
                 Beta1(10, 12) = 1.64

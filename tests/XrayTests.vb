@@ -25,6 +25,13 @@ Public Class XrayTests
             ' Exp(-6.3) at 100 keV, with lead's large buildup just above its K edge.
             Dim lead = CDbl(XrayRate(form, "1", "100")) / rate
             Assert.InRange(lead, 0.001, 0.3)
+            ' At 130 kV, 4.5 and 5 mm of lead are 15 and 16 mean free paths: more lead passes less.
+            TypeInto(form.txtEnterVoltage, "130")
+            TypeInto(form.txtXrayShieldThickness2, "5")
+            Dim thicker = CDbl(XrayRate(form, "1", "100"))
+            TypeInto(form.txtXrayShieldThickness2, "4.5")
+            Assert.True(thicker < CDbl(XrayRate(form, "1", "100")))
+            TypeInto(form.txtEnterVoltage, "100")
             form.cboXRayShieldMaterial2.SelectedItem = "Aluminum"
             TypeInto(form.txtXrayShieldThickness2, "1")
             Assert.InRange(CDbl(XrayRate(form, "1", "100")) / rate, 0.9, 1)
