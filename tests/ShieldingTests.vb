@@ -32,7 +32,7 @@ Public Class ShieldingTests
             form.optAttenuation.Checked = True
             form.chkUseBuildup.Checked = True
             Assert.True(ShieldedRate(form, "Lead", "17", "Na-24") < ShieldedRate(form, "Lead", "14", "Na-24"))
-            ' F-18's 0.511 MeV line at 32 and 36 mean free paths.
+            ' F-18's 0.511 MeV line at 32 and 36 mean free paths: more lead passes less here too.
             Assert.True(ShieldedRate(form, "Lead", "20", "F-18") < ShieldedRate(form, "Lead", "18", "F-18"))
             ' Ba-133's 0.36 and 0.38 MeV lines through a metre of concrete, about 23 mean free paths.
             Dim concreteBuiltUp = ShieldedRate(form, "Concrete", "100", "Ba-133")
